@@ -178,6 +178,24 @@ Module Common
     Public exitprogram As Boolean
     Public FromWhat As Short
 
+    ''' <summary>
+    ''' Where the record in FromWhat came from. 0 is the benchmark sizing that the wizard runs.
+    ''' </summary>
+    Public Enum eDataSource As Short
+        BenchMark = 0
+    End Enum
+
+    ''' <summary>
+    ''' Carrier layouts in the index order of PR.CarrierSizing; SA.Carrier keeps one as a Short.
+    ''' </summary>
+    Public Enum CarrierType As Short
+        NONE = 0
+        BELT_DRIVE = 1
+        LEAD_SCREW = 2
+        PARALLEL_BELT_DRIVE = 3
+        PLATE_ROD = 4
+    End Enum
+
     Public UseExisting As Boolean
     Public WhichSegment As Short
 

@@ -20,6 +20,110 @@ Friend Class PneumAcc
 		AddHandler Me.Load, AddressOf PneumAcc_Load
 	End Sub
 
+    ''' <summary>
+    ''' Shows the choices kept in PR for the actuator in SelectedSA and only the options that
+    ''' actuator offers. Setting the controls fires their handlers, which write the same values
+    ''' back into PR; ShockChecks waits until Loading is cleared and then runs once.
+    ''' </summary>
+    Private Sub PneumAcc_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim CushPercent As Single
+        Try
+            Loading = True
+            CenterForm(Me)
+            PR.CurrentScreen = 40
+
+            ChosenActuator.Text = SelectedSA.BriefConfig
+
+            ' Supports, mounts, plates and T-nuts: the count the sizing found is shown beside the
+            ' box for the count ordered.
+            TubeSupport.Visible = SelectedSA.AllowTS
+            QtyTube2.Visible = SelectedSA.AllowTS
+            DisplaySupports.Visible = SelectedSA.AllowTS
+            DisplaySupports.Text = SelectedSA.Supports & " Required"
+            QtyTube2.Text = CStr(PR.TubeSupport)
+            FootMounts.Visible = (SelectedSA.FootMount <> 1)
+            QtyFoot2.Visible = (SelectedSA.FootMount <> 1)
+            QtyFoot2.Text = CStr(PR.FootMount)
+            MP.Visible = SelectedSA.AllowMount
+            MountPlates2.Visible = SelectedSA.AllowMount
+            IncludedPlates.Visible = SelectedSA.AllowMount
+            IncludedPlates.Text = SelectedSA.Supports & " Required"
+            MountPlates2.Text = CStr(PR.MountPlates)
+            ' CalculateTnuts counts T-nuts only when AllowTNuts is 0.
+            AdditionalTNuts.Visible = (SelectedSA.AllowTNuts = 0)
+            TNuts2.Visible = (SelectedSA.AllowTNuts = 0)
+            DisplayTNuts.Visible = (SelectedSA.AllowTNuts = 0)
+            DisplayTNuts.Text = SelectedSA.TNuts & " Included"
+            TNuts2.Text = CStr(PR.AddTNuts)
+
+            FloatMount.Visible = SelectedSA.AllowFloat
+            If PR.FloatMount = 1 Then FloatMount.CheckState = System.Windows.Forms.CheckState.Checked Else FloatMount.CheckState = System.Windows.Forms.CheckState.Unchecked
+            If PR.SingleEnd Then SingleEnd.CheckState = System.Windows.Forms.CheckState.Checked Else SingleEnd.CheckState = System.Windows.Forms.CheckState.Unchecked
+            Ports.Visible = SelectedSA.Allow4Port
+            If PR.FourPort(0) Then LeftPort.CheckState = System.Windows.Forms.CheckState.Checked
+            If PR.FourPort(1) Then RightPort.CheckState = System.Windows.Forms.CheckState.Checked
+
+            ' MXP actuators choose their ports in MXPorts; the others use the metric option and
+            ' its port group. GetConfigurator reads PR.MetricAct and PR.Taper the same way.
+            If SelectedSA.Actuator.Contains("MXP") Then
+                MetricOption.Visible = False
+                MetricPort.Visible = False
+                MXPorts.Visible = True
+                SingleEnd.Visible = True
+                If PR.MetricAct = 0 Then
+                    NPTButton.Checked = True
+                ElseIf PR.Taper Then
+                    MetrTaperButton.Checked = True
+                Else
+                    MetrParButton.Checked = True
+                End If
+            Else
+                MXPorts.Visible = False
+                SingleEnd.Visible = (SelectedSA.AllowSingleEnd = 2)
+                If PR.MetricAct <> 0 Then MetricOption.CheckState = System.Windows.Forms.CheckState.Checked Else MetricOption.CheckState = System.Windows.Forms.CheckState.Unchecked
+                MetricPort.Visible = (PR.MetricAct = 1 And SelectedSA.AllowParallel = True)
+                If PR.Taper Then TaperOption.Checked = True Else ParallelOption.Checked = True
+            End If
+
+            ' APF is offered on BC3 actuators other than the dual BC3D, as in ShockChecks.
+            frmAPF.Visible = InStr(SelectedSA.Actuator, "BC3") > 0 And InStr(SelectedSA.ConfigString, "BC3D") = 0
+            If PR.APF = 1 Then chkAPF.CheckState = System.Windows.Forms.CheckState.Checked
+
+            ' Shocks: the cushion share is worked out as in btnNext_Click, a zero KE counting as
+            ' over capacity.
+            If SelectedSA.KE = 0 Then
+                CushPercent = 101
+            Else
+                CushPercent = (SelectedSA.CushionValue / SelectedSA.KE) * 100
+            End If
+            Percentnone.Text = VB6.Format(CushPercent, "0") & "%"
+            UseShocks.Visible = (CushPercent > 100)
+            ExceedsCapacity.Visible = (CushPercent > 100 And SelectedSA.KE <> 0)
+            CushionMessage.Enabled = (CushPercent <= 100)
+            TellNoShocks.Visible = False
+            ShockSpecs.Visible = False
+            ' Shocks can be chosen only when the sizing found one for this actuator.
+            LightDuty.Enabled = (SelectedSA.ShockSelected <> "Failed" And SelectedSA.ShockSelected <> "None")
+            If PR.ShockAlignment = 1 Then AlignmentNeeded.CheckState = System.Windows.Forms.CheckState.Checked
+            RigidQuantity2.Text = CStr(PR.ShockQuantity(0))
+            AdjQuantity2.Text = CStr(PR.ShockQuantity(1))
+            If PR.ShocksType(0) Then
+                LightDuty.Checked = True
+            ElseIf PR.ShocksType(1) Then
+                ShockHardware.Checked = True
+            Else
+                NoShocks.Checked = True
+            End If
+
+            Loading = False
+            ShockChecks()
+            PnMDIForm.UpdateMenus()
+        Catch ex As Exception
+            Loading = False
+            report_error("PneumAcc.PneumAcc_Load", "Exception", "Exception: " & ex.ToString)
+        End Try
+    End Sub
+
     Private Sub chkAPF_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkAPF.CheckStateChanged
         Try
 

@@ -38,14 +38,14 @@ Partial Module PneumBandandLS
 			AllAdvPrf.PrData.View = System.Windows.Forms.View.Details
 			' Widths are given in twips and converted to pixels; at 96 DPI, 900 twips is 60
 			' pixels.
-			AllAdvPrf.PrData.Columns.Add("SegmentNo", "Segment", VB6.TwipsToPixelsX(900))
-			AllAdvPrf.PrData.Columns.Add("Accel", "Acceleraton", VB6.TwipsToPixelsX(1300))
-			AllAdvPrf.PrData.Columns.Add("Velocity", "Final Velocity", VB6.TwipsToPixelsX(1300))
-			AllAdvPrf.PrData.Columns.Add("TimeMove", "Move Time", VB6.TwipsToPixelsX(1100))
-			AllAdvPrf.PrData.Columns.Add("AbsTime", "Total Time", VB6.TwipsToPixelsX(1000))
-			AllAdvPrf.PrData.Columns.Add("Distance", "This Move", VB6.TwipsToPixelsX(1100))
-			AllAdvPrf.PrData.Columns.Add("AbsDist", "Abs Distance", VB6.TwipsToPixelsX(1300))
-			AllAdvPrf.PrData.Columns.Add("Error", "Error", VB6.TwipsToPixelsX(650))
+			AllAdvPrf.PrData.Columns.Add("SegmentNo", "Segment", CInt(VB6.TwipsToPixelsX(900)))
+			AllAdvPrf.PrData.Columns.Add("Accel", "Acceleraton", CInt(VB6.TwipsToPixelsX(1300)))
+			AllAdvPrf.PrData.Columns.Add("Velocity", "Final Velocity", CInt(VB6.TwipsToPixelsX(1300)))
+			AllAdvPrf.PrData.Columns.Add("TimeMove", "Move Time", CInt(VB6.TwipsToPixelsX(1100)))
+			AllAdvPrf.PrData.Columns.Add("AbsTime", "Total Time", CInt(VB6.TwipsToPixelsX(1000)))
+			AllAdvPrf.PrData.Columns.Add("Distance", "This Move", CInt(VB6.TwipsToPixelsX(1100)))
+			AllAdvPrf.PrData.Columns.Add("AbsDist", "Abs Distance", CInt(VB6.TwipsToPixelsX(1300)))
+			AllAdvPrf.PrData.Columns.Add("Error", "Error", CInt(VB6.TwipsToPixelsX(650)))
             PASelect.Close()
 			
 			' FreeFile returns an unused file number; each layout branch closes it once reading
@@ -187,10 +187,9 @@ Partial Module PneumBandandLS
 				
 				Input(f, PR.Series(3))
 				
-				' Only these two versions store Series(4) to Series(6); "Vers. 4.0.0 Test" and
-				' "Vers. 4.1.0 Alpha" do not. Adding a version here moves every following field by
-				' three.
-				If fileVersion = "Vers. 4.1.1 Alpha" Or fileVersion = "Vers. 4.0.0" Then
+				' Only these versions, and the current "Vers. 4.0.1" that SavePneumApp writes, store
+				' Series(4) to Series(6); "Vers. 4.0.0 Test" and "Vers. 4.1.0 Alpha" do not.
+				If fileVersion = "Vers. 4.1.1 Alpha" Or fileVersion = "Vers. 4.0.0" Or fileVersion = TOLOSIZE_VERSION Then
 					
 					Input(f, PR.Series(4))
 					
@@ -339,7 +338,7 @@ Partial Module PneumBandandLS
 				
 				' Only the 4.x formats append two ignored fields, then ActinListLoad and WhereAt.
 				' Older files leave both as they were before the load.
-				If fileVersion = "Vers. 4.0.0 Test" Or fileVersion = "Vers. 4.1.0 Alpha" Or fileVersion = "Vers. 4.1.1 Alpha" Or fileVersion = "Vers. 4.0.0" Then
+				If fileVersion = "Vers. 4.0.0 Test" Or fileVersion = "Vers. 4.1.0 Alpha" Or fileVersion = "Vers. 4.1.1 Alpha" Or fileVersion = "Vers. 4.0.0" Or fileVersion = TOLOSIZE_VERSION Then
 					
 					Input(f, temp)
 					
@@ -688,7 +687,7 @@ Partial Module PneumBandandLS
 
 			' This list must match the one at the ActinListLoad/WhereAt read. Only these versions
 			' restore the screen from the stored WhereAt.
-			If fileVersion = "Vers. 4.0.0 Test" Or fileVersion = "Vers. 4.1.0 Alpha" Or fileVersion = "Vers. 4.1.1 Alpha" Or fileVersion = "Vers. 4.0.0" Then
+			If fileVersion = "Vers. 4.0.0 Test" Or fileVersion = "Vers. 4.1.0 Alpha" Or fileVersion = "Vers. 4.1.1 Alpha" Or fileVersion = "Vers. 4.0.0" Or fileVersion = TOLOSIZE_VERSION Then
 				
 				
 				' WhereAt 1 and 2 reopen the earlier screens without sizing; 2 also rebuilds the

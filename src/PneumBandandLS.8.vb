@@ -13,8 +13,6 @@ Partial Module PneumBandandLS
             Dim i, k As Short
 
             Change = False
-            PR.Initialize()
-            BPR.Initialize()
 
             If PR.ActuatorSelected <> BPR.ActuatorSelected Then Change = True
             If PR.ActuatorType <> BPR.ActuatorType Then Change = True

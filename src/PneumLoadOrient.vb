@@ -631,16 +631,15 @@ Friend Class PneumLoadOrient
         Try
 
             Dim sqlQuery As String
-            ' The database file is read from the application folder. The Jet 4.0 provider is
-            ' available only to 32-bit processes.
-            Dim dbConnectionString As [String] = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\actuators.mdb;"
-            Dim dbConnection As New System.Data.OleDb.OleDbConnection(dbConnectionString)
+            ' The series list lives in the SQLite catalogue beside the exe.
+            Dim dbConnectionString As [String] = My.Settings.pneumaticConnectionString
+            Dim dbConnection As New Mono.Data.Sqlite.SqliteConnection(dbConnectionString)
             dbConnection.Open()
 
             sqlQuery = "SELECT * FROM InfoLookup WHERE ID1=1"
-            Dim cmd As New System.Data.OleDb.OleDbCommand(sqlQuery, dbConnection)
+            Dim cmd As New Mono.Data.Sqlite.SqliteCommand(sqlQuery, dbConnection)
 
-            Dim reader As System.Data.OleDb.OleDbDataReader = cmd.ExecuteReader
+            Dim reader As Mono.Data.Sqlite.SqliteDataReader = cmd.ExecuteReader
             ' If several rows match, the last one wins. If none match, the count stays 0 and no
             ' dynamic boxes are built.
             While reader.Read()
@@ -662,18 +661,18 @@ Friend Class PneumLoadOrient
     Public Function GetActuatorSeriesNames(ByVal key As Integer) As String
         Dim value As String = ""
         Try
-            Dim dbConnectionString As [String] = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\actuators.mdb;"
+            Dim dbConnectionString As [String] = My.Settings.pneumaticConnectionString
             value = "error"
             ' Keys are shifted twice, once by the caller and once here, so series y of the form
             ' reads row ID1 = y + 2. With 3 actuators, rows 2, 3 and 4 give the names, and row 1
             ' holds the count that GetActuators reads.
             key = key + 1
-            Dim dbConnection As New System.Data.OleDb.OleDbConnection(dbConnectionString)
+            Dim dbConnection As New Mono.Data.Sqlite.SqliteConnection(dbConnectionString)
             dbConnection.Open()
-            Dim cmd As System.Data.OleDb.OleDbCommand
-            Dim reader As System.Data.OleDb.OleDbDataReader
+            Dim cmd As Mono.Data.Sqlite.SqliteCommand
+            Dim reader As Mono.Data.Sqlite.SqliteDataReader
             Dim sqlQuery As [String] = "SELECT * FROM InfoLookup WHERE ID1=?"
-            cmd = New System.Data.OleDb.OleDbCommand(sqlQuery, dbConnection)
+            cmd = New Mono.Data.Sqlite.SqliteCommand(sqlQuery, dbConnection)
             ' OLE DB binds parameters by position, not by name, so the single ? gets this value
             ' whatever name is given.
             cmd.Parameters.AddWithValue("@ID1", key)
@@ -696,19 +695,19 @@ Friend Class PneumLoadOrient
     Public Function GetActuatorQuantity(ByVal key As Integer) As String
         Dim value As String
         Try
-            Dim dbConnectionString As [String] = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\actuators.mdb;"
+            Dim dbConnectionString As [String] = My.Settings.pneumaticConnectionString
             value = "error"
             ' The key is shifted twice here too, so list index temp reads Data2 from row ID1 =
             ' temp + 2.
             key = key + 1
-            Dim dbConnection As New System.Data.OleDb.OleDbConnection(dbConnectionString)
+            Dim dbConnection As New Mono.Data.Sqlite.SqliteConnection(dbConnectionString)
             dbConnection.Open()
 
             Dim sqlQuery As [String] = "SELECT * FROM InfoLookup WHERE ID1=?"
-            Dim cmd As New System.Data.OleDb.OleDbCommand(sqlQuery, dbConnection)
+            Dim cmd As New Mono.Data.Sqlite.SqliteCommand(sqlQuery, dbConnection)
             cmd.Parameters.AddWithValue("@ID1", key)
 
-            Dim reader As System.Data.OleDb.OleDbDataReader = cmd.ExecuteReader
+            Dim reader As Mono.Data.Sqlite.SqliteDataReader = cmd.ExecuteReader
             While reader.Read()
                 value = String.Format("{0}", reader("Data2"))
             End While

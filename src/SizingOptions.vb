@@ -29,6 +29,17 @@ Partial Friend Class SizingOptions
 		
 	End Sub
 	
+	''' <summary>
+	''' Hooked by AddHandler in New. The choice is stored on each click, as FirstSoMany is.
+	''' </summary>
+	Private Sub DisplayFailed_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		Try
+			UserSettings.FailedOnes = CShort(DisplayFailed.Value)
+		Catch ex As Exception
+			Common.report_error("SizingOptions.DisplayFailed_ClickEvent", "Exception", "Exception: " & ex.ToString)
+		End Try
+	End Sub
+	
 	Private Sub SizingOptions_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		
 		Try

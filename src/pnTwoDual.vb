@@ -46,6 +46,7 @@ Friend Class pnTwoDual
 	Private Sub Distance_Change(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Distance.Change
 		Try
 			If Not Loading Then
+				PR.Dual180Distance = Val(Distance.Text)
 				' Typing a distance marks it user-defined only while Define Distance is selected.
 				If DefineDistance.Checked Then
 					PR.DefaultDistanceDual180 = False

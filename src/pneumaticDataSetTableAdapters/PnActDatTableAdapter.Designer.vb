@@ -6,20 +6,20 @@ Namespace pneumaticDataSetTableAdapters
     Partial Public Class PnActDatTableAdapter
         Inherits Global.System.ComponentModel.Component
         
-        Private _connection As Global.System.Data.OleDb.OleDbConnection
+        Private _connection As Global.Mono.Data.Sqlite.SqliteConnection
         
-        Private _commandCollection() As Global.System.Data.OleDb.OleDbCommand
+        Private _commandCollection() As Global.Mono.Data.Sqlite.SqliteCommand
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
-            Me._connection = New Global.System.Data.OleDb.OleDbConnection()
+            Me._connection = New Global.Mono.Data.Sqlite.SqliteConnection()
             Me._connection.ConnectionString = My.MySettings.Default.pneumaticConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitCommandCollection()
-            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
-            Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection = New Global.Mono.Data.Sqlite.SqliteCommand(0) {}
+            Me._commandCollection(0) = New Global.Mono.Data.Sqlite.SqliteCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT Actuator, Family, [Bore Size], [Allow External Shock], [Allow Adj Shock], " & _
                 "[Caliper Disk Brake], [Foot Mounts], [Tube Supports], [Float Mounts], [Mounting " & _
