@@ -38,7 +38,7 @@ CREATE TABLE PnActDat (
     Extra2 TEXT NOT NULL DEFAULT '', Extra3 TEXT NOT NULL DEFAULT '', [Allow APF] SMALLINT NOT NULL DEFAULT 0);
 
 -- Sizing reads Actuator positions in this order. At 60 psi a 5 lb load fits every bore; a 500 lb
--- load fails every bore whose Max Load Fz is under 500 (the 1 in bores also lack the force).
+-- load fails every bore whose Max Load Fz is under 500 (bores of 1 in and under also lack the force).
 INSERT INTO PnActDat (Actuator, Family, [Bore Size], [Max Load Fz], [Max Load Fy], BendingX, BendingY, BendingZ,
     [Maximum Stroke], [Weight per Inch], [Base Weight], [Weight Carrier], Ix, Shock) VALUES
     ('BC210',  'BC2',   1,      60,  30,  15,   60,  20, 120, 0.10,  1.8, 0.35, 0.045, 'ECO08-'),
