@@ -34,15 +34,13 @@ Friend Class PneumAcc
 
             ChosenActuator.Text = SelectedSA.BriefConfig
 
-            ' Supports, mounts, plates and T-nuts: the count the sizing found is shown beside the
-            ' box for the count ordered.
+            ' Supports, plates and T-nuts are shown only where the actuator offers them, with the
+            ' count the sizing found beside the box for the count ordered.
             TubeSupport.Visible = SelectedSA.AllowTS
             QtyTube2.Visible = SelectedSA.AllowTS
             DisplaySupports.Visible = SelectedSA.AllowTS
             DisplaySupports.Text = SelectedSA.Supports & " Required"
             QtyTube2.Text = CStr(PR.TubeSupport)
-            FootMounts.Visible = (SelectedSA.FootMount <> 1)
-            QtyFoot2.Visible = (SelectedSA.FootMount <> 1)
             QtyFoot2.Text = CStr(PR.FootMount)
             MP.Visible = SelectedSA.AllowMount
             MountPlates2.Visible = SelectedSA.AllowMount
