@@ -131,10 +131,9 @@ Friend Class PDFOptions
                         Dim prevMDI As Form = objForm.MdiParent
                         Dim prevLoc As Point = objForm.Location
                         objForm.Hide()
-                        ' Detaching from the MDI parent makes the form a top-level window, so
-                        ' Location (0, 0) is the screen corner and the MDI client area cannot clip
-                        ' it.
-                        objForm.MdiParent = Nothing
+                        ' The form stays in the MDI parent: under Mono a form taken out of it
+                        ' throws on every later move or resize. Location (0, 0) is the corner of
+                        ' the MDI client area.
                         objForm.TopMost = True
                         objForm.Location = New Point(0, 0)
                         ' BitBlt copies the pixels that are on screen, so the form must be shown,
@@ -187,7 +186,6 @@ Friend Class PDFOptions
                         Dim prevMDI As Form = objForm.MdiParent
                         Dim prevLoc As Point = objForm.Location
                         objForm.Hide()
-                        objForm.MdiParent = Nothing
                         objForm.Location = New Point(0, 0)
                         objForm.Show()
                         objForm.FormBorderStyle = Windows.Forms.FormBorderStyle.None
@@ -428,6 +426,7 @@ Friend Class PDFOptions
                 End With
 
             Catch ex1 As Exception
+                report_error("PDFOptions.PDFIt_Click", "Exception", "Exception: " & ex1.ToString)
 
                 ' Cleanup and leave
                 objForm.Close()

@@ -411,7 +411,7 @@ L0:
 	''' </summary>
 	Sub CloseScreens()
 		Try
-			If NullTest = True Then
+			If NullTest = True Or (CurrentForm IsNot Nothing AndAlso CurrentForm.Visible) Then
 				CurrentForm.Close()
 			End If
 			
@@ -655,7 +655,7 @@ L0:
 	
 	''' <summary>
 	''' Handles only the File menu New item. The toolbar New button uses btnNew_Click_2, which also
-	''' closes screens, clears the record and reinitializes PR.
+	''' clears the record and reinitializes PR.
 	''' </summary>
 	Public Sub btnNew_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuNew.Click
 		Try
@@ -668,6 +668,7 @@ L0:
 					mnuSave_Click(mnuSave, New System.EventArgs())
 				End If
 			End If
+			Call CloseScreens()
 			WhereAt = 1
 			PR.FurthestScreen = 0
 			'new application
@@ -675,6 +676,7 @@ L0:
 			If varpass = 6 Then
 				AllDialogsOpen.FileName = ""
 				AllDialogsSave.FileName = ""
+				btnNext.Visible = True
 				Call PASelect.Show()
 			End If
 			
@@ -1174,6 +1176,7 @@ ErrorHandler:
 				End If
 				
 				PASelect.Location = New Point(200, 200)
+				btnNext.Visible = True
 				Call PASelect.Show()
 				PR.Initialize()
 			End If

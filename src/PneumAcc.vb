@@ -406,8 +406,10 @@ Friend Class PneumAcc
             ' Sub leaves this form open.
             If SelectedSA.ShockMountError = "Failed" And PR.ShockAlignment = 0 And (PR.ShocksType(0) Or PR.ShocksType(1) Or CushPercent > 100) Then
                 MsgBox("A moment is created which is greater than the actuator's specifications when stopping the load with the shock.  You need to choose to align the shocks to the load's center of gravity")
+                DoNotAdvance = True
                 Exit Sub
             End If
+            DoNotAdvance = False
 
 
             ' Closing raises FormClosed, and so applies the zero-quantity rule, before the

@@ -711,7 +711,7 @@ Partial Module PneumBandandLS
                     ' Swept air is piston area times Cap * 60 per minute, scaled to free air by
                     ' (gauge + 14.7) / 14.7. This metric branch overwrites the value on each
                     ' motion, so the last motion's value remains.
-                    SA(MatchedActuators).SweepVolume = 3.14159 * ((InchtoMM(SA(MatchedActuators).Bore) / 2) ^ 2) * (MD(n).Cap * 60) / 1000
+                    SA(MatchedActuators).SweepVolume = 3.14159 * ((InchtoMM(SA(MatchedActuators).Bore) / 2) ^ 2) * (Abs(MD(n).Cap) * 60) / 1000
                     SA(MatchedActuators).SweepVolume = SA(MatchedActuators).SweepVolume * (((BarstoPSI(MD(n).Pressure) + 14.7) - CalcPressureDrop(MMtoInch(DistanceTemp), SA(MatchedActuators).Bore)) / 14.7)
                 Else
                     ' Dividing by 1728 gives cubic feet. For example, a 2 in bore at 20 in/s gives

@@ -1,0 +1,38 @@
+Option Strict Off
+Option Explicit On
+Imports PneumSize
+Imports Microsoft.VisualBasic.Compatibility.VB6
+
+''' <summary>Job 6 (sizing and results) through the wizard, and the ratings it rests on.</summary>
+Public Class SizingTests
+    <Fact>
+    Sub SizingListsPassingActuatorsByPrice()
+        Wizard.ToResults("5")
+        Dim r = Wizard.Forms.PneumResults
+        Assert.Equal(4, WhereAt)
+        Assert.Equal(7, r.ListActuators.Items.Count)
+        Assert.Equal(0, r.NoMatch.Items.Count)
+        Dim prices = Enumerable.Range(0, 7).Select(Function(i) SA(Support.GetItemData(r.ListActuators, i)).IndividualPrice).ToList()
+        Assert.Equal(prices.OrderBy(Function(p) p), prices)
+        Assert.StartsWith("LS06", CStr(r.ListActuators.Items(0)))
+    End Sub
+
+    <Fact>
+    Sub AHeavyLoadMakesTheSmallBoresFailWithTheirReasons()
+        Wizard.ToResults("500")
+        Dim r = Wizard.Forms.PneumResults
+        Assert.Equal(4, WhereAt)
+        Assert.Equal({"BC320", "BC325"}, r.ListActuators.Items.Cast(Of String)().Select(Function(s) s.Substring(0, 5)).OrderBy(Function(s) s))
+        Assert.Equal(5, r.NoMatch.Items.Count)
+        r.ViewNoMatch.PerformClick()
+        r.NoMatch.SelectedIndex = 0
+        Dim verdict = "", reasons = ""
+        Wizard.Run(Sub() r.WhyNoGood.PerformClick(), Sub(f)
+                                                         verdict = CType(f, pnWhyFailed).Didit.Text
+                                                         reasons = CType(f, pnWhyFailed).Reasons.Text
+                                                         CType(f, pnWhyFailed).Done.PerformClick()
+                                                     End Sub)
+        Assert.Equal("Failed", verdict)
+        Assert.Contains("Fail", reasons)
+    End Sub
+End Class

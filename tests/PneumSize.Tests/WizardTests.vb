@@ -1,0 +1,126 @@
+Option Strict Off
+Option Explicit On
+Imports PneumSize
+
+''' <summary>Jobs 2–5 (new application, step 2, profile, loads) and the rules they rest on.</summary>
+Public Class WizardTests
+
+    <Fact>
+    Sub NewApplicationTakesTheUnitsAndResetsTheRecord()
+        Wizard.ToResults()
+        Wizard.NewApplication("Metric", toolbar:=False)
+        Assert.Equal(2, WhereAt)
+        Assert.Equal("Metric", UserSettings.Units)
+        Assert.Equal(-1, NumberMotions)
+        Assert.Equal(0, PR.Stroke)
+        Assert.Equal("mm", Wizard.Forms.PneumLoadOrient.LengthUnit.Text)
+        Wizard.NewApplication("English")
+        Assert.Equal("in", Wizard.Forms.PneumLoadOrient.LengthUnit.Text)
+    End Sub
+
+    <Fact>
+    Sub StepTwoChoicesLandInTheRecord()
+        Wizard.NewApplication()
+        Dim f = Wizard.Forms.PneumLoadOrient
+        Dim extra = f.ActSelection.Controls.OfType(Of CheckBox)().Select(Function(c) c.Text).ToList()
+        Assert.Contains("MXP-N", extra)
+        Assert.Contains("MXP-P", extra)
+        Dim seen = Wizard.Step2("BC3 LS MXP-N", 3, "25", "Standard Dual180")
+        Assert.Empty(seen)
+        Assert.Equal(3, WhereAt)
+        Assert.Equal(New Short() {0, 1, 0, 1, 1, 0, 0}, PR.Series.Take(7).ToArray())
+        Assert.Equal(New Short() {1, 0, 1, 0, 0}, PR.CarrierSizing)
+        Assert.Equal(3, PR.Orientation)
+        Assert.Equal(25, PR.Stroke)
+    End Sub
+
+    <Fact>
+    Sub StepTwoNextRefusesWithoutSeriesCarrierOrientationOrStroke()
+        Wizard.NewApplication()
+        Dim none = Wizard.Step2(series:="", carriers:="Standard")
+        Dim noCarrier = Wizard.Step2(carriers:="")
+        Assert.Equal({"At least one actuator series needs to be selected and one carrier type"}, none)
+        Assert.Equal(none, noCarrier)
+        Dim noOrientation = Wizard.Step2(orientation:=0)
+        Dim noStroke = Wizard.Step2(stroke:="0")
+        Assert.Equal({"An orientation needs to be selected and stroke must be greater than 0"}, noOrientation)
+        Assert.Equal(noOrientation, noStroke)
+        Assert.Equal(2, WhereAt)
+        Assert.Empty(Wizard.Step2())
+        Assert.Equal(3, WhereAt)
+    End Sub
+
+    <Fact>
+    Sub MotionsAndDwellsMakeTheProfileListAndGraph()
+        Wizard.NewApplication()
+        Wizard.Step2()
+        Assert.Equal({FailedMessages(37)}, Wizard.SizeIt())
+        Wizard.AddMotion("10", "1")
+        Wizard.AddDwell("0.5")
+        Dim p = Wizard.Forms.AllAdvPrf
+        Assert.Equal(1, NumberMotions)
+        Assert.True(MD(0).IsProfile)
+        Assert.Equal(10, MD(0).Distance)
+        Assert.False(MD(1).IsProfile)
+        Assert.Equal(0.5!, MD(1).DwellTime)
+        Assert.True(p.PrData.Items.Count >= 2)
+        Assert.NotEmpty(p.ZedGraphControl1.GraphPane.CurveList)
+        Assert.Equal({"Number of Cycles must be greater than zero"}, Wizard.SizeIt("0"))
+        Assert.Equal(3, WhereAt)
+    End Sub
+
+    <Fact>
+    Sub ADwellOfZeroIsRefused()
+        Wizard.NewApplication()
+        Wizard.Step2()
+        Assert.Contains(FailedMessages(35), Wizard.AddDwell("0"))
+        Assert.Equal(-1, NumberMotions)
+    End Sub
+
+    <Fact>
+    Sub LoadsLandOnTheSegmentAndTheLoadDialogFollowsTheOrientation()
+        Wizard.NewApplication()
+        Wizard.Step2(orientation:=2)
+        Dim answer As New Wizard.LoadAnswer("7")
+        Wizard.AddMotion("10", "1", answer:=answer)
+        Assert.Equal({"AllBasPrf", "AllLoading", "AllHDnL"}, answer.Seen)
+        Assert.Equal(0, MD(0).NumberLoads)
+        Assert.Equal(7, MD(0).LFD(0).ActLoad)
+        Assert.Equal({"7.00"}, answer.Listed)
+    End Sub
+
+    <Fact>
+    Sub ALoadDialogTickBoxSetsItsOwnSupport()
+        Wizard.NewApplication()
+        Wizard.Step2()
+        Dim answer As New Wizard.LoadAnswer("5") With {.LoadDialog = Sub(f) Wizard.Click(CType(f, AllHUpL).Prevent(1))}
+        Wizard.AddMotion("10", "1", answer:=answer)
+        Assert.Equal(New Short() {0, 1, 0}, MD(0).LFD(0).Supported.Take(3).ToArray())
+    End Sub
+
+    <Fact>
+    Sub LoadsDoneRefusesASegmentWithoutLoads()
+        Wizard.NewApplication()
+        Wizard.Step2()
+        Assert.Contains(FailedMessages(62), Wizard.AddMotion("10", "1", load:="0"))
+    End Sub
+
+    <Fact>
+    Sub InsertWhatButtonsPickWhatIsInserted()
+        Wizard.NewApplication()
+        Wizard.Step2()
+        Wizard.AddMotion("10", "1")
+        Dim p = Wizard.Forms.AllAdvPrf
+        p.PrData.Items(0).Selected = True
+        Wizard.Click(p.PrData)
+        Dim answer As New Wizard.LoadAnswer("5") With {.Dwell = "0.5"}
+        Wizard.Run(Sub() Wizard.Main.mnuInsertProfile.PerformClick(),
+                   Sub(f)
+                       If TypeOf f Is InsertWhat Then CType(f, InsertWhat).Choose_Renamed(2).PerformClick() Else answer.Answer(f)
+                   End Sub)
+        Assert.Equal(1, NumberMotions)
+        Assert.False(MD(0).IsProfile)
+        Assert.Equal(0.5!, MD(0).DwellTime)
+        Assert.True(MD(1).IsProfile)
+    End Sub
+End Class
