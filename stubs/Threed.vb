@@ -43,6 +43,12 @@ Namespace Global.AxThreed
             End If
         End Sub
 
+        ''' <summary>The ribbon's picture is in OcxState, which is not to be had: its Name is shown instead.</summary>
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            If Text = "" Then Text = Name
+        End Sub
+
         Protected Overrides Sub OnClick(ByVal e As EventArgs)
             MyBase.OnClick(e)
             RaiseEvent ClickEvent(Me, New ISSRICtrlEvents_ClickEvent())
