@@ -5,13 +5,12 @@ Option Explicit On
 
 Public Class StartTests
     <Fact>
-    Sub AcceptingTheDisclaimerShowsTheMainWindowWithSettingsRead()
-        Dim main = PneumSize.My.MyProject.Forms.PnMDIForm
-        Ui.Answering(Sub(f) If TypeOf f Is PneumSize.LogoDiscl Then CType(f, PneumSize.LogoDiscl).Accept.PerformClick(),
-                     Sub() main.Show())
+    Sub AcceptingTheDisclaimerShowsTheMainWindowWithItsMenusAndToolbar()
+        Wizard.Start()
         Assert.False(PneumSize.exitprogram)
-        Assert.True(main.Visible)
-        Assert.Equal("English", PneumSize.UserSettings.Units)
-        Assert.Equal("US Dollars", PneumSize.UserSettings.Monetary)
+        Assert.True(Wizard.Main.Visible)
+        Assert.True(Wizard.Main.mnuFile.Visible)
+        Assert.True(Wizard.Main.btnNew.Visible)
+        Assert.Equal("Start a New Application?", PneumSize.FailedMessages(26))
     End Sub
 End Class
