@@ -8,15 +8,6 @@ Imports System.Collections.Generic
 ''' </summary>
 Public Class PrintTests
 
-    ''' <summary>A sized application on the sizing report (step 7): LS06 chosen, configurator "LS06 SK20.000".</summary>
-    Shared Sub ToReport()
-        Wizard.ToResults()
-        Wizard.ToAccessories()
-        Wizard.NextStep()
-        Wizard.NextStep()
-        Assert.Equal(7, PneumSize.WhereAt)
-    End Sub
-
     Shared ReadOnly Property PdfFolder As String
         Get
             Return IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
@@ -73,7 +64,7 @@ Public Class PrintTests
 
     <Fact>
     Sub PrintPutsTheChosenPageOnTheDefaultPrinter()
-        ToReport()
+        Wizard.ToReport()
         Dim before = PdfFiles()
         Print("1", "ReportOption")
         Dim printed = NewPdfs(before, 1)
@@ -86,7 +77,7 @@ Public Class PrintTests
 
     <Fact>
     Sub SaveReportToPdfRunsToItsEndLeavingNoWindowAndLogsWhatTheHostLacks()
-        ToReport()
+        Wizard.ToReport()
         Dim formsBefore = Application.OpenForms.Cast(Of Form).ToList()
         Dim logBefore = LogLength()
         Dim screen = PneumSize.PR.CurrentScreen
@@ -107,7 +98,7 @@ Public Class PrintTests
 
     <Fact>
     Sub TheTickedOptionsPickThePagesAndNoCopiesPrintNothing()
-        ToReport()
+        Wizard.ToReport()
         Dim before = PdfFiles()
         Print("1", "BreakDownOption", "LoadProfile")
         Assert.Equal({False, True, False, False, True}, PneumSize.Pages.Take(5).ToArray())
@@ -126,7 +117,7 @@ Public Class PrintTests
 
     <Fact>
     Sub SaveReportToPdfWithNoPageTickedMakesNoDocument()
-        ToReport()
+        Wizard.ToReport()
         Dim logBefore = LogLength()
         Wizard.Main.mnuPDF.PerformClick()
         Application.DoEvents()

@@ -30,15 +30,6 @@ Public Class SettingsTests
                           End Sub)
     End Function
 
-    ''' <summary>A sized application brought to the report (step 7), where Report Setup is offered.</summary>
-    Shared Sub ToReport()
-        Wizard.ToResults()
-        Wizard.ToAccessories()
-        Wizard.NextStep()
-        Wizard.NextStep()
-        Assert.Equal(7, CInt(PneumSize.WhereAt))
-    End Sub
-
     ''' <summary>Program Settings > Report Setup: the defaults typed, then Done answered with answer.</summary>
     Shared Function ReportSetup(ByVal answer As DialogResult, Optional ByVal priceBox As List(Of Boolean) = Nothing) As List(Of String)
         Return Wizard.Run(Sub() Wizard.Main.mnuReportSetup.PerformClick(),
@@ -72,7 +63,7 @@ Public Class SettingsTests
                 Assert.Equal(10S, PneumSize.UserSettings.FirstSoMany)
                 Assert.Equal(0S, PneumSize.UserSettings.FailedOnes)
 
-                ToReport()
+                Wizard.ToReport()
                 Dim rep = Wizard.Forms.AllReport
                 Assert.Equal("1.35", rep.ExRate.Text)
                 Assert.Equal("Euros", rep.Monetary.Text)
@@ -200,7 +191,7 @@ Public Class SettingsTests
     Sub ReportSetupAnsweredNoKeepsTheDefaultsButLeavesTheApplication()
         KeepingSettings(
             Sub()
-                ToReport()
+                Wizard.ToReport()
                 Dim customer = PneumSize.PR.Customer
                 Assert.Equal({"Apply the Default Settings into the current Application"}, ReportSetup(DialogResult.No))
                 Assert.Equal("Acme Tools", PneumSize.UserSettings.Customer)
@@ -217,7 +208,7 @@ Public Class SettingsTests
                 Wizard.Main.mnuLanguage.PerformClick()
                 Wizard.Forms.SystemSettings.Equiv.Text = "1"
                 Wizard.Forms.SystemSettings.Done.PerformClick()
-                ToReport()
+                Wizard.ToReport()
                 Assert.False(Wizard.Forms.AllReport.ExData.Visible)
                 Assert.EndsWith(PneumSize.UserSettings.Monetary, Wizard.Forms.AllReport.Price.Text)
             End Sub)

@@ -207,4 +207,13 @@ Friend Module Wizard
     Function NextStep(Optional ByVal dialogs As Action(Of Form) = Nothing) As List(Of String)
         Return Run(Sub() Main.btnNext.PerformClick(), dialogs)
     End Function
+
+    ''' <summary>A sized application on the sizing report (step 7): LS06 chosen, configurator "LS06 SK20.000".</summary>
+    Sub ToReport()
+        ToResults()
+        ToAccessories()
+        NextStep()
+        NextStep()
+        Assert.Equal(7, CInt(PneumSize.WhereAt))
+    End Sub
 End Module
