@@ -10,18 +10,31 @@ Friend Module Ui
 
     ''' <summary>
     ''' Runs the step; every modal dialog it opens (message boxes included) is handed to answer on the
-    ''' UI thread, which clicks or closes it. Returns the texts of the message boxes seen.
+    ''' UI thread once it has been shown, as a user sees it, and answer clicks or closes it. Returns the
+    ''' texts of the message boxes seen. An exception thrown by an answer closes that dialog and every
+    ''' later one, so that the step ends, and then fails the test.
     ''' </summary>
     Function Answering(ByVal answer As Action(Of Form), ByVal stepToRun As Action) As List(Of String)
         Dim seen As New List(Of String)
         Dim handled As New HashSet(Of Form)
+        Dim failure As Exception = Nothing
         Dim ticker As New Timer With {.Interval = 100}
         AddHandler ticker.Tick, Sub()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If f.Modal AndAlso f.Visible AndAlso Not handled.Contains(f) Then
-                                            handled.Add(f)
+                                        If Not (f.Modal AndAlso f.Visible AndAlso Shown(f)) Then Continue For
+                                        If failure IsNot Nothing Then
+                                            f.Close()
+                                        ElseIf handled.Add(f) Then
                                             If IsMessageBox(f) Then seen.Add(MessageText(f))
-                                            answer(f)
+                                            f.BeginInvoke(New MethodInvoker(
+                                                Sub()
+                                                    Try
+                                                        If failure Is Nothing Then answer(f)
+                                                    Catch ex As Exception
+                                                        failure = ex
+                                                        If Not f.IsDisposed Then f.Close()
+                                                    End Try
+                                                End Sub))
                                         End If
                                     Next
                                 End Sub
@@ -33,12 +46,18 @@ Friend Module Ui
             ticker.Stop()
             ticker.Dispose()
         End Try
+        If failure IsNot Nothing Then Throw New Xunit.Sdk.XunitException("An answer to a dialog failed: " & failure.ToString())
         Return seen
     End Function
 
-    ''' <summary>Runs the step, pressing the given button on every message box (OK for the others).</summary>
-    Function Messages(ByVal stepToRun As Action, Optional ByVal button As DialogResult = DialogResult.OK) As List(Of String)
-        Return Answering(Sub(f) Reply(f, button), stepToRun)
+    ''' <summary>
+    ''' Whether the form's Shown has been raised, which Mono's Form does once Load has returned: a form
+    ''' whose Load calls DoEvents (CenterForm does) is already visible and modal before its Load has
+    ''' made all its controls.
+    ''' </summary>
+    Function Shown(ByVal f As Form) As Boolean
+        Dim field = GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return field Is Nothing OrElse CBool(field.GetValue(f))
     End Function
 
     Function IsMessageBox(ByVal f As Form) As Boolean

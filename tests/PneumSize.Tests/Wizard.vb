@@ -29,16 +29,15 @@ Friend Module Wizard
     ''' </summary>
     Function Run(ByVal stepToRun As Action, Optional ByVal dialogs As Action(Of Form) = Nothing,
                  Optional ByVal reply As Func(Of String, DialogResult) = Nothing) As List(Of String)
-        Return Ui.Answering(Sub(f) f.BeginInvoke(New MethodInvoker(
-            Sub()
-                If Ui.IsMessageBox(f) Then
-                    Ui.Reply(f, If(reply Is Nothing, DialogResult.OK, reply(Ui.MessageText(f))))
-                ElseIf dialogs IsNot Nothing Then
-                    dialogs(f)
-                Else
-                    f.Close()
-                End If
-            End Sub)), stepToRun)
+        Return Ui.Answering(Sub(f)
+                                If Ui.IsMessageBox(f) Then
+                                    Ui.Reply(f, If(reply Is Nothing, DialogResult.OK, reply(Ui.MessageText(f))))
+                                ElseIf dialogs IsNot Nothing Then
+                                    dialogs(f)
+                                Else
+                                    f.Close()
+                                End If
+                            End Sub, stepToRun)
     End Function
 
     ''' <summary>
