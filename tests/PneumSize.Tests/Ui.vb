@@ -10,21 +10,24 @@ Friend Module Ui
 
     ''' <summary>
     ''' Runs the step; every modal dialog it opens (message boxes included) is handed to answer on the
-    ''' UI thread once it has been shown, as a user sees it, and answer clicks or closes it. Returns the
-    ''' texts of the message boxes seen. An exception thrown by an answer closes that dialog and every
-    ''' later one, so that the step ends, and then fails the test.
+    ''' UI thread at each showing, once its Load has returned, as a user sees it, and answer clicks or
+    ''' closes it. Returns the texts of the message boxes seen. An exception thrown by an answer closes
+    ''' that dialog and every later one, so that the step ends, and then fails the test.
     ''' </summary>
     Function Answering(ByVal answer As Action(Of Form), ByVal stepToRun As Action) As List(Of String)
         Dim seen As New List(Of String)
         Dim handled As New HashSet(Of Form)
+        Dim watched As New HashSet(Of Form)
+        Dim hidden As EventHandler = Sub(sender, e) If Not DirectCast(sender, Form).Visible Then handled.Remove(DirectCast(sender, Form))
         Dim failure As Exception = Nothing
         Dim ticker As New Timer With {.Interval = 100}
         AddHandler ticker.Tick, Sub()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        If Not (f.Modal AndAlso f.Visible AndAlso Shown(f)) Then Continue For
+                                        If Not (f.Modal AndAlso f.Visible) OrElse Loading(f) Then Continue For
                                         If failure IsNot Nothing Then
                                             f.Close()
                                         ElseIf handled.Add(f) Then
+                                            If watched.Add(f) Then AddHandler f.VisibleChanged, hidden
                                             If IsMessageBox(f) Then seen.Add(MessageText(f))
                                             f.BeginInvoke(New MethodInvoker(
                                                 Sub()
@@ -45,19 +48,20 @@ Friend Module Ui
         Finally
             ticker.Stop()
             ticker.Dispose()
+            For Each f In watched
+                RemoveHandler f.VisibleChanged, hidden
+            Next
         End Try
         If failure IsNot Nothing Then Throw New Xunit.Sdk.XunitException("An answer to a dialog failed: " & failure.ToString())
         Return seen
     End Function
 
     ''' <summary>
-    ''' Whether the form's Shown has been raised, which Mono's Form does once Load has returned: a form
-    ''' whose Load calls DoEvents (CenterForm does) is already visible and modal before its Load has
-    ''' made all its controls.
+    ''' Whether the form's own Load handler is on the stack: a form whose Load calls DoEvents (CenterForm
+    ''' does) is visible and modal before its Load has made all its controls, at every showing.
     ''' </summary>
-    Function Shown(ByVal f As Form) As Boolean
-        Dim field = GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Return field Is Nothing OrElse CBool(field.GetValue(f))
+    Function Loading(ByVal f As Form) As Boolean
+        Return New Diagnostics.StackTrace().GetFrames().Any(Function(s) s.GetMethod().DeclaringType Is f.GetType() AndAlso s.GetMethod().Name.EndsWith("_Load"))
     End Function
 
     Function IsMessageBox(ByVal f As Form) As Boolean
