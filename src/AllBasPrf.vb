@@ -475,12 +475,12 @@ Friend Class AllBasPrf
 
                 Cancelling = False
                 Me.Close()
+                ' These run after Close returns; a failed check leaves the dialog open and the
+                ' profile as it was.
+                AllAdvPrf.AddVel2()
+                AllAdvPrf.ZedGraphControl1.GraphPane.CurveList.Clear()
+                AllAdvPrf.DrawGraph()
             End If
-            ' These run after Close returns, and also when a check failed and the dialog stays
-            ' open.
-            AllAdvPrf.AddVel2()
-            AllAdvPrf.ZedGraphControl1.GraphPane.CurveList.Clear()
-            AllAdvPrf.DrawGraph()
         Catch ex As Exception
             MsgBox("Caught something: AllBasPrf Done_Click")
             Console.WriteLine("Caught something: AllBasPrf Done_Click")
@@ -661,14 +661,16 @@ Friend Class AllBasPrf
     Private Sub MoveDistance_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveDistance.TextChanged
         Try
             Dim val As Single
-            ' Empty or non-numeric text becomes 0, and only the upper bound is enforced. Writing
-            ' the text back raises this handler once more, which finds nothing to change.
-            Single.TryParse(MoveDistance.Text, val)
+            ' Empty or non-numeric text becomes 0, and only the upper bound is enforced. The text
+            ' is written back only then, so a decimal such as "2." can be typed; writing it back
+            ' raises this handler once more, which finds nothing to change.
+            Dim valid As Boolean = Single.TryParse(MoveDistance.Text, val)
             If val > MoveDistanceMaxValue Then
                 val = MoveDistanceMaxValue
+                valid = False
             End If
 
-            MoveDistance.Text = val
+            If Not valid Then MoveDistance.Text = val
 
             MD(Needed).Distance = MoveDistance.Text
             ' Keeps the constant-speed distance no longer than the move.
@@ -685,16 +687,16 @@ Friend Class AllBasPrf
 
     Private Sub MoveTime_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveTime.TextChanged
         Try
-            ' A lone "." is left as typed so a decimal can be started. Any other text is rewritten
-            ' to its parsed value, or to 0 if it does not parse.
+            ' A lone "." is left as typed so a decimal can be started. Text that does not parse is
+            ' rewritten to 0; a number, "1." included, is left as typed.
             If Not MoveTime.Text = "." Then
                 Dim val As Single
-                Single.TryParse(MoveTime.Text, val)
+                Dim valid As Boolean = Single.TryParse(MoveTime.Text, val)
 
                 MD(Needed).TotalTime = val
                 ' The accel/decel time may not exceed the move time.
                 AccDecTime.MaxValue = val
-                MoveTime.Text = val
+                If Not valid Then MoveTime.Text = val
             End If
         Catch ex As Exception
             MsgBox("Caught something: AllBasPrf MoveTime_TextChanged")

@@ -85,7 +85,8 @@ Friend Class AllHDnF
 				MD(WhichSegment).LFD(EditWhichLoad).IsLoad = False
 			End If
 			BrDescription.Text = MD(WhichSegment).LFD(EditWhichLoad).Description
-			MD(WhichSegment).LFD(EditWhichLoad).Initialize()
+			' Only a new entry is initialised; an edited one keeps its values.
+			If Not EditLoads Then MD(WhichSegment).LFD(EditWhichLoad).Initialize()
 			' The Supported values map to CheckState as 0 Unchecked, 1 Checked and 2
 			' Indeterminate. Setting the state fires Prevent_CheckStateChanged, which writes the
 			' same value back.
@@ -93,8 +94,7 @@ Friend Class AllHDnF
 			Prevent(1).CheckState = CType(MD(WhichSegment).LFD(EditWhichLoad).Supported(1), System.Windows.Forms.CheckState)
 			Prevent(2).CheckState = CType(MD(WhichSegment).LFD(EditWhichLoad).Supported(2), System.Windows.Forms.CheckState)
 			PData = Nothing
-			' This runs after Initialize, so the boxes show the values as they stand after it.
-			' EditLoads is then cleared so the refill happens once.
+			' EditLoads is cleared so the refill happens once.
 			If EditLoads Then
 				Fx.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(0), "0.00")
 				Fy.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(1), "0.00")

@@ -108,7 +108,7 @@ Friend Class AllVertF
             ' An index past NumberLoads is a new load. The array grows to that index, ReDim
             ' Preserve keeps the earlier loads, and the new entry starts with IsLoad False.
             If EditWhichLoad <= MD(WhichSegment).NumberLoads Then
-                MD(WhichSegment).LFD(EditWhichLoad).Initialize()
+                If Not EditLoads Then MD(WhichSegment).LFD(EditWhichLoad).Initialize()
                 ' Setting Text fires the TextChanged handlers, which parse the shown text back
                 ' into the load. Because of the "0.00" format, a stored force of 1.234 is written
                 ' back as 1.23.
@@ -129,10 +129,10 @@ Friend Class AllVertF
             Else
                 GuidesMoments.Visible = False
             End If
-            ' The entry is resized again and reinitialized before its Supported flags are copied
-            ' to the check boxes below.
+            ' The entry is resized again and, unless it is being edited, reinitialized before its
+            ' Supported flags are copied to the check boxes below.
             ReDim Preserve MD(WhichSegment).LFD(EditWhichLoad)
-            MD(WhichSegment).LFD(EditWhichLoad).Initialize()
+            If Not EditLoads Then MD(WhichSegment).LFD(EditWhichLoad).Initialize()
 
             ' Each assignment fires its CheckStateChanged handler, which writes the same value
             ' back into Supported. With Option Strict Off, 0, 1 and 2 map to Unchecked, Checked

@@ -232,10 +232,11 @@ L0:
 					'***from choose actuator and how much load to the profile
 					Dim temp As Integer
 					
-					' tst stays True while nothing is chosen. The four series flags are checked
-					' first, and a click on the dyn button counts as a series choice.
+					' tst stays True while nothing is chosen. The seven series flags (the four fixed
+					' boxes and the catalogue boxes, ticked when shown) are checked first, and a click
+					' on the dyn button counts as a series choice.
 					tst = True
-					For temp = 0 To 3
+					For temp = 0 To 6
 						If PR.Series(temp) = 1 Then
 							tst = False
 						End If

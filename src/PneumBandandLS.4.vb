@@ -17,6 +17,9 @@ Partial Module PneumBandandLS
             ' Initialize the current record pneumatic profile data items.
             ReDim PD(0)
             PD.Initialize()
+            ' A new application keeps no motions of the one before: one blank slot, as when every
+            ' motion is deleted.
+            ReDim MD(0)
 
             Needed = 0
             NumberMotions = -1

@@ -51,9 +51,10 @@ Friend Class PneumLoadOrient
             Dim temp As Short
             Dim Error_Renamed As Boolean = True
             listDyn = list1
-            ' Series(0) to Series(3) are written by the BC2, BC3, BC4 and LinearSlides boxes. Only
-            ' 1 (Checked) passes; Indeterminate (2) does not count.
-            For temp = 0 To 3
+            ' Series(0) to Series(3) are written by the BC2, BC3, BC4 and LinearSlides boxes, and
+            ' Series(4) to Series(6) by the catalogue boxes. Only 1 (Checked) passes;
+            ' Indeterminate (2) does not count.
+            For temp = 0 To 6
                 If PR.Series(temp) = 1 Then
                     Error_Renamed = False
                 End If

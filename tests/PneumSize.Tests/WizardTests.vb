@@ -1,5 +1,6 @@
 Option Strict Off
 Option Explicit On
+Imports System.Collections.Generic
 Imports PneumSize
 
 ''' <summary>Jobs 2–5 (new application, step 2, profile, loads) and the rules they rest on.</summary>
@@ -75,6 +76,81 @@ Public Class WizardTests
         Wizard.Step2()
         Assert.Contains(FailedMessages(35), Wizard.AddDwell("0"))
         Assert.Equal(-1, NumberMotions)
+    End Sub
+
+    <Fact>
+    Sub ARefusedMotionLeavesTheProfileAsItWas()
+        Wizard.NewApplication()
+        Wizard.Step2()
+        Wizard.AddMotion("10", "1")
+        Dim rows = Wizard.Forms.AllAdvPrf.PrData.Items.Count
+        Dim answer As New Wizard.LoadAnswer("5")
+        Assert.Equal({FailedMessages(56)}, Wizard.AddMotion("0", "1", answer:=answer))
+        Assert.Equal({"AllBasPrf"}, answer.Seen)
+        Assert.Equal(0, NumberMotions)
+        Assert.Equal(rows, Wizard.Forms.AllAdvPrf.PrData.Items.Count)
+    End Sub
+
+    ''' <summary>Types into the box key by key, at the caret, as a user does.</summary>
+    Shared Sub Keys(ByVal box As TextBox, ByVal typed As String)
+        box.SelectAll()
+        For Each c In typed
+            box.SelectedText = c
+        Next
+    End Sub
+
+    <Fact>
+    Sub DecimalsCanBeTypedIntoMoveTimeAndMoveDistance()
+        Wizard.NewApplication()
+        Wizard.Step2()
+        Dim typed As New List(Of String)
+        Dim answer As New Wizard.LoadAnswer("5") With {.Motion = Sub(f)
+                                                                    Dim m = DirectCast(f, AllBasPrf)
+                                                                    m.ByTime.Checked = True
+                                                                    Keys(m.MoveDistance, "2.5")
+                                                                    Keys(m.MoveTime, "1.5")
+                                                                    typed.AddRange({m.MoveDistance.Text, m.MoveTime.Text})
+                                                                End Sub}
+        Wizard.Run(Sub() Wizard.Forms.AllAdvPrf.AddVel.PerformClick(), AddressOf answer.Answer)
+        Assert.Equal({"2.5", "1.5"}, typed)
+        Assert.Equal(2.5!, MD(0).Distance)
+        Assert.Equal(1.5!, MD(0).TotalTime)
+    End Sub
+
+    <Fact>
+    Sub EditingAForceShowsAndKeepsItsValues()
+        For Each orientation In {2, 5}
+            Wizard.NewApplication()
+            Wizard.Step2(orientation:=orientation)
+            Dim shown As New List(Of String)
+            Dim editing = False
+            Wizard.Run(Sub() Wizard.Forms.AllAdvPrf.AddVel.PerformClick(),
+                       Sub(f)
+                           If TypeOf f Is AllBasPrf Then
+                               Wizard.Move("10", "1")(f)
+                               CType(f, AllBasPrf).Done.PerformClick()
+                           ElseIf TypeOf f Is AllLoading Then
+                               Dim l = CType(f, AllLoading)
+                               l.AddForce.PerformClick()
+                               l.Loads.Items(0).Focused = True
+                               editing = True
+                               l.EditIt.PerformClick()
+                               l.Done.PerformClick()
+                           Else
+                               Dim boxes = {"Fx", "Fy", "Fz"}.Select(Function(n) Wizard.Find(f, n)).ToList()
+                               If editing Then
+                                   shown.AddRange(boxes.Select(Function(b) b.Text))
+                               Else
+                                   boxes(0).Text = "5"
+                                   boxes(1).Text = "3"
+                                   boxes(2).Text = "8"
+                               End If
+                               CType(Wizard.Find(f, "Done"), Button).PerformClick()
+                           End If
+                       End Sub)
+            Assert.Equal({"5.00", "3.00", "8.00"}, shown)
+            Assert.Equal({5.0!, 3.0!, 8.0!}, MD(0).LFD(0).Force)
+        Next
     End Sub
 
     <Fact>
