@@ -1759,6 +1759,7 @@ Friend Class AllAdvPrf
     End Sub
     Private Sub NumberCycles2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumberCycles2.TextChanged
         Try
+            If Not IsHandleCreated Then Exit Sub ' a value the Designer gives while the form is built is not stored
 
             ' Text that does not parse sets PR.Cycles to 0.
             Single.TryParse(NumberCycles2.Text, PR.Cycles)

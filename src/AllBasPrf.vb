@@ -321,6 +321,7 @@ Friend Class AllBasPrf
 
     Private Sub PressureAvail_Change(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PressureAvail.TextChanged
         Try
+            If Not IsHandleCreated Then Exit Sub ' a value the Designer gives while the form is built is not stored
             ' CSng throws on empty or non-numeric text, which lands in the outer Catch. Writing
             ' "100" raises this handler again, and it then stops because 100 is not above the
             ' limit.

@@ -238,6 +238,7 @@ Friend Class AllReport
 
     Private Sub txtQuote_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtQuote.TextChanged
         Try
+            If Not IsHandleCreated Then Exit Sub ' a value the Designer gives while the form is built is not stored
             PR.CustomPrice = txtQuote.Text
         Catch excep As Exception
             report_error("AllReport.txtQuote_TextChanged", "Exception", "Exception: " + excep.ToString())

@@ -22,6 +22,7 @@ Friend Class AllSideF
 
 	Private Sub BrDescription_TextChanged(ByVal eventSender As Object, ByVal eventArgs As System.EventArgs) Handles BrDescription.TextChanged
         Try
+            If Not IsHandleCreated Then Exit Sub ' a value the Designer gives while the form is built is not stored
             MD(WhichSegment).LFD(EditWhichLoad).Description = BrDescription.Text
         Catch ex As Exception
             Call report_error("AllSideF.BrDescription_TextChanged", "Exception", "Exception: " & ex.ToString)

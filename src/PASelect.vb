@@ -7,6 +7,7 @@ Friend Class PASelect
     Private Sub ChooseEnglish_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ChooseEnglish.CheckedChanged
 
         Try
+            If Not IsHandleCreated Then Exit Sub ' a value the Designer gives while the form is built is not stored
             ' CheckedChanged fires for the button losing the check as well, so only the newly
             ' checked one stores its unit.
             If CBool(eventSender.Checked) Then

@@ -555,6 +555,7 @@ Friend Class PneumLoadOrient
 
     Private Sub Standard_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Standard.CheckStateChanged
         Try
+            If Not IsHandleCreated Then Exit Sub ' a value the Designer gives while the form is built is not stored
             PR.CarrierSizing(0) = Standard.CheckState
 
         Catch e As Exception

@@ -53,6 +53,7 @@ Friend Class PneumSwitches
 	
 	Private Sub chkAPFCable_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkAPFCable.CheckStateChanged
 		Try
+			If Not IsHandleCreated Then Exit Sub ' a value the Designer gives while the form is built is not stored
 			PR.APFCable = chkAPFCable.CheckState
 		Catch excep As System.Exception
 			

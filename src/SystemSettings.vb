@@ -48,6 +48,7 @@ Friend Class SystemSettings
 
     Private Sub Monetary_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Monetary.TextChanged
         Try
+            If Not IsHandleCreated Then Exit Sub ' a value the Designer gives while the form is built is not stored
 
             UserSettings.Monetary = Monetary.Text
 

@@ -202,6 +202,34 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Sub StoredValuesSurviveTheFormsBeingBuilt()
+        KeepingSettings(
+            Sub()
+                PneumSize.UserSettings.Units = "Metric"
+                Wizard.Forms.PASelect = Nothing
+                Wizard.Run(Sub() Wizard.Main.mnuNew.PerformClick(), reply:=Function(t) If(t = PneumSize.FailedMessages(26), DialogResult.Yes, DialogResult.No))
+                Assert.True(Wizard.Forms.PASelect.ChooseMetric.Checked)
+                Assert.Equal("Metric", PneumSize.UserSettings.Units)
+
+                PneumSize.UserSettings.Monetary = "Euro"
+                Wizard.Forms.SystemSettings = Nothing
+                Wizard.Main.mnuLanguage.PerformClick()
+                Assert.Equal("Euro", Wizard.Forms.SystemSettings.Monetary.Text)
+                Wizard.Forms.SystemSettings.Done.PerformClick()
+                Assert.Equal("Euro", PneumSize.UserSettings.Monetary)
+
+                Wizard.NewApplication()
+                Wizard.Step2()
+                Wizard.AddMotion("10", "1")
+                Wizard.SizeIt("600")
+                Wizard.Run(Sub() Wizard.Main.btnPrevious.PerformClick())
+                Assert.Equal(3, PneumSize.WhereAt)
+                Assert.Equal("600", Wizard.Forms.AllAdvPrf.NumberCycles2.Text)
+                Assert.Equal(600.0!, PneumSize.PR.Cycles)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub AnExchangeRateOfOneHidesTheRateLine()
         KeepingSettings(
             Sub()
