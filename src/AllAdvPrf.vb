@@ -240,6 +240,8 @@ Friend Class AllAdvPrf
             Profile.Plot.Axis(MSChart20Lib.VtChAxisId.VtChAxisIdY).AxisTitle.Text = "Velocity (" & User.Velocity & ")"
 
             PrData.View = View.Details
+            ' LoadPneumApp adds the same columns, and runs this directly, before the form shows.
+            PrData.Columns.Clear()
             ' Widths are given in twips and turned into pixels; 900 twips is 60 pixels at 96 dpi.
             PrData.Columns.Add("SegmentNo", "Segment", CInt(Compatibility.VB6.TwipsToPixelsX(900)))
             PrData.Columns.Add("Accel", "Acceleraton", CInt(Compatibility.VB6.TwipsToPixelsX(1300)))

@@ -28,6 +28,8 @@ Partial Module PneumBandandLS
 
             PneumStruct.PR.ForceCenter.Initialize()
             PneumStruct.PR.LatestAct = ""
+            PneumStruct.PR.Reference = ""
+            PneumStruct.PR.Configurator = ""
             PneumStruct.PR.ShockAlignment = 0
 
             PneumStruct.PR.DisplayItems = 0

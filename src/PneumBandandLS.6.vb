@@ -897,6 +897,11 @@ Partial Module PneumBandandLS
 				
                 Common.Loading = False
 			End If
+			' A load that ran through leaves the saved-state copies as SavePneumApp does, so
+			' Anychange reports only what changes after opening.
+			BPR = PR
+			BMD = CType(VB6.CopyArray(MD), MotionData())
+			BNumberMotions = NumberMotions
 			
 		Catch excep As Exception
             ' Any read failure is reported here under this procedure's name, including running
