@@ -221,7 +221,7 @@ Friend Class AllLoading
                 Degrees(2).Text = PData.LangRetrieve(100)
                 Done.Text = PData.LangRetrieve(113)
                 Me.Text = PData.LangRetrieve(180)
-                Loads.Columns(2).Text = PData.LangRetrieve(176)
+                Loads.Columns(1).Text = PData.LangRetrieve(176)
             End If
             ' load the proper pictures and angle of incline locations
             If PR.Orientation = 4 Then

@@ -55,6 +55,7 @@ Friend Class AllReport
             End If
 
             CenterForm(Me)
+            If UserSettings.LogoFile <> "" Then DisplayLogo()
             txtRef.Text = PR.Reference
 
             PData = New PneumaticData

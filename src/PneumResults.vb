@@ -136,14 +136,17 @@ Friend Class PneumResults
             SortByPrice()
             Dim I As Short
 
+            ' Sizing Settings decide how many of the cheapest passing actuators are listed and
+            ' whether the failed ones are.
             For I = 0 To MatchedActuators
                 If SA(I).Passed Then
+                    If ListActuators.Items.Count >= UserSettings.FirstSoMany Then Continue For
                     ListActuators.Items.Add((SA(I).BriefConfig))
                     ' Once failed entries go to NoMatch, a row's list position no longer matches
                     ' its SA index. The SA index is kept as item data and read back through
                     ' GetItemData.
                     SetItemData(ListActuators, ListActuators.Items.Count - 1, I)
-                Else
+                ElseIf UserSettings.FailedOnes <> 0 Then
                     NoMatch.Items.Add((SA(I).BriefConfig))
                     SetItemData(NoMatch, NoMatch.Items.Count - 1, I)
                 End If

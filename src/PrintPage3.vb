@@ -138,7 +138,7 @@ Public Class PrintPage3
         ' land at 470. The motion and segment columns use only j, so they are redrawn at the same
         ' spot for every load.
         For i = 0 To Common.MD(j).NumberLoads
-          g.DrawString(j, drawFont4, Brushes.Black, Common.Table1.TableLoc.X + 5, Common.Table1.TableLoc.Y + 10 + 20 * j)
+          g.DrawString(j + 1, drawFont4, Brushes.Black, Common.Table1.TableLoc.X + 5, Common.Table1.TableLoc.Y + 10 + 20 * j)
           g.DrawString(segmentstring, drawFont4, Brushes.Black, Common.Table1.TableLoc.X + 55, Common.Table1.TableLoc.Y + 10 + 20 * j)
 
           g.DrawString(VB6.Format(Common.MD(j).LFD(i).ActLoad, "0.00"), drawFont4, Brushes.Black, Common.Table1.TableLoc.X + 125, Common.Table1.TableLoc.Y + 10 + 20 * j + 20 * i)

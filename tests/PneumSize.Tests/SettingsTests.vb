@@ -230,6 +230,22 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Sub TheDistributorLogoShowsOnTheSizingReport()
+        Dim logo = IO.Path.Combine(IO.Path.GetTempPath(), "pneumsize-logo.png")
+        Using picture As New Drawing.Bitmap(40, 20)
+            picture.Save(logo, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        KeepingSettings(
+            Sub()
+                PneumSize.UserSettings.LogoFile = logo
+                Wizard.ToReport()
+                Dim shown = Wizard.Forms.AllReport.DistLogo.Image
+                Assert.NotNull(shown)
+                Assert.Equal(New Drawing.Size(40, 20), shown.Size)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub AnExchangeRateOfOneHidesTheRateLine()
         KeepingSettings(
             Sub()

@@ -18,6 +18,27 @@ Public Class SizingTests
     End Sub
 
     <Fact>
+    Sub SizingSettingsListTheFirstSoManyCheapestAndTheFailedOnlyWhenAsked()
+        SettingsTests.KeepingSettings(
+            Sub()
+                UserSettings.FirstSoMany = 3
+                UserSettings.FailedOnes = 0
+                Wizard.ToResults("100")
+                Dim r = Wizard.Forms.PneumResults
+                Dim passing = Enumerable.Range(0, MatchedActuators + 1).Where(Function(i) SA(i).Passed).ToList()
+                Assert.True(passing.Count > 3)
+                Assert.Equal(passing.Take(3), Enumerable.Range(0, r.ListActuators.Items.Count).Select(Function(i) CInt(Support.GetItemData(r.ListActuators, i))))
+                Assert.Empty(r.NoMatch.Items)
+                UserSettings.FailedOnes = 1
+                Wizard.Run(Sub() Wizard.Main.btnPrevious.PerformClick())
+                Wizard.SizeIt()
+                r = Wizard.Forms.PneumResults
+                Assert.NotEmpty(r.NoMatch.Items)
+                Assert.Equal(MatchedActuators + 1 - passing.Count, r.NoMatch.Items.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub AHeavyLoadMakesTheSmallBoresFailWithTheirReasons()
         Wizard.ToResults("500")
         Dim r = Wizard.Forms.PneumResults
