@@ -20,6 +20,7 @@ Friend Module Ui
         Dim watched As New HashSet(Of Form)
         Dim hidden As EventHandler = Sub(sender, e) If Not DirectCast(sender, Form).Visible Then handled.Remove(DirectCast(sender, Form))
         Dim failure As Exception = Nothing
+        Dim active = True
         Dim ticker As New Timer With {.Interval = 100}
         AddHandler ticker.Tick, Sub()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -31,6 +32,13 @@ Friend Module Ui
                                             If IsMessageBox(f) Then seen.Add(MessageText(f))
                                             f.BeginInvoke(New MethodInvoker(
                                                 Sub()
+                                                    ' Not after the step, nor on a dialog hidden since or
+                                                    ' whose Load has begun meanwhile (then a later tick retries).
+                                                    If Not active OrElse f.IsDisposed OrElse Not f.Visible Then Return
+                                                    If Loading(f) Then
+                                                        handled.Remove(f)
+                                                        Return
+                                                    End If
                                                     Try
                                                         If failure Is Nothing Then answer(f)
                                                     Catch ex As Exception
@@ -46,6 +54,7 @@ Friend Module Ui
             stepToRun()
             Application.DoEvents()
         Finally
+            active = False
             ticker.Stop()
             ticker.Dispose()
             For Each f In watched
