@@ -382,6 +382,9 @@ Friend Class PneumAcc
             ' Closing here also runs the FormClosed rule before the results form reappears.
             Me.Close()
             PneumResults.Show()
+            ' The new results form is the current screen again, so New, Open and the next sizing
+            ' close it rather than show its old list.
+            CurrentForm = PneumResults
 
         Catch ex As Exception
             report_error("PneumAcc.btnPrevious_Click", "Exception", "Exception: " & ex.ToString)

@@ -39,6 +39,17 @@ Public Class SizingTests
     End Sub
 
     <Fact>
+    Sub ResultsShownAgainByPreviousGiveWayToTheNextSizing()
+        Wizard.ToResults("5")
+        Wizard.ToAccessories()
+        Wizard.Run(Sub() Wizard.Main.btnPrevious.PerformClick())
+        Assert.Equal(4, WhereAt)
+        Wizard.ToResults("500")
+        Assert.Equal(2, Wizard.Forms.PneumResults.ListActuators.Items.Count)
+        Assert.Single(Application.OpenForms.OfType(Of PneumResults)())
+    End Sub
+
+    <Fact>
     Sub AHeavyLoadMakesTheSmallBoresFailWithTheirReasons()
         Wizard.ToResults("500")
         Dim r = Wizard.Forms.PneumResults
