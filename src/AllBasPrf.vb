@@ -230,7 +230,7 @@ Friend Class AllBasPrf
                 If ByTime.Checked Then
                     TimeFrame.Visible = True
                     SpeedFrame.Visible = False
-                    ReDim Preserve MD(Needed)
+                    If UBound(MD) < Needed Then ReDim Preserve MD(Needed)
 
                     MD(Needed).ByTime = True
                     MethodTime.Item(MD(Needed).Method).Checked = True
@@ -255,7 +255,7 @@ Friend Class AllBasPrf
                 If ByTime.Checked Then
                     TimeFrame.Visible = True
                     SpeedFrame.Visible = False
-                    ReDim Preserve MD(Needed)
+                    If UBound(MD) < Needed Then ReDim Preserve MD(Needed)
                     MD(Needed).ByTime = True
                     MethodTime.Item(MD(Needed).Method).Checked = True
                     If Loading = False Then MoveTime.Focus()

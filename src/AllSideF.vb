@@ -87,6 +87,7 @@ Friend Class AllSideF
                 ' ReDim Preserve keeps the existing entries.
                 MD(WhichSegment).NumberLoads = EditWhichLoad
                 ReDim Preserve MD(WhichSegment).LFD(EditWhichLoad)
+                MD(WhichSegment).LFD(EditWhichLoad).Initialize()
                 ' The new entry is created as a force record, not a load.
                 MD(WhichSegment).LFD(EditWhichLoad).IsLoad = False
             End If

@@ -229,7 +229,7 @@ Friend Class PneumLoadOrient
                 TempChk.Font = formFont
                 Me.list1.Add(TempChk)
                 AddHandler TempChk.Click, AddressOf test1_click
-                TempChk.Checked = True
+                If Not dynIsClicked Then TempChk.Checked = True
                 yPos = 20 + y * 20
 
             Next
@@ -245,10 +245,15 @@ Friend Class PneumLoadOrient
             Standard.Checked = True
             BC3.Checked = True
             ' These values match every dynamic box being checked at creation, before any click
-            ' runs test1_click.
-            PR.Series(4) = 1
-            PR.Series(5) = 1
-            PR.Series(6) = 1
+            ' runs test1_click. After a click the boxes keep the user's ticks, which test1_click
+            ' reads back.
+            If dynIsClicked Then
+                test1_click(Nothing, Nothing)
+            Else
+                PR.Series(4) = 1
+                PR.Series(5) = 1
+                PR.Series(6) = 1
+            End If
 
         Catch e1 As Exception
             MsgBox("Caught something: szPenum Form1_Load")

@@ -119,7 +119,7 @@ Public Class WizardTests
 
     <Fact>
     Sub EditingAForceShowsAndKeepsItsValues()
-        For Each orientation In {2, 5}
+        For Each orientation In {2, 3, 5}
             Wizard.NewApplication()
             Wizard.Step2(orientation:=orientation)
             Dim shown As New List(Of String)
@@ -151,6 +151,41 @@ Public Class WizardTests
             Assert.Equal({"5.00", "3.00", "8.00"}, shown)
             Assert.Equal({5.0!, 3.0!, 8.0!}, MD(0).LFD(0).Force)
         Next
+    End Sub
+
+    <Fact>
+    Sub EditingAnEarlierMotionKeepsTheMotionsAfterIt()
+        Wizard.NewApplication()
+        Wizard.Step2()
+        Wizard.AddMotion("10", "1")
+        Dim bySpeed As New Wizard.LoadAnswer("5") With {.Motion = Sub(f)
+                                                                     Dim m = DirectCast(f, AllBasPrf)
+                                                                     m.BySpeed.Checked = True
+                                                                     m.MoveDistance.Text = "2"
+                                                                     m.MaxVel.Text = "8"
+                                                                     m.PressureAvail.Text = "60"
+                                                                 End Sub}
+        Wizard.Run(Sub() Wizard.Forms.AllAdvPrf.AddVel.PerformClick(), AddressOf bySpeed.Answer)
+        Wizard.AddDwell("0.5")
+        Dim p = Wizard.Forms.AllAdvPrf
+        p.PrData.Items(0).Selected = True
+        Wizard.Click(p.PrData)
+        Dim edit As New Wizard.LoadAnswer("0") With {.Motion = Sub(f) DirectCast(f, AllBasPrf).MoveTime.Text = "2"}
+        Wizard.Run(Sub() p.EditMotion.PerformClick(), AddressOf edit.Answer)
+        Assert.Equal(2, NumberMotions)
+        Assert.Equal(2.0!, MD(0).TotalTime)
+        Assert.False(MD(1).ByTime)
+        Assert.Equal(0.5!, MD(2).DwellTime)
+    End Sub
+
+    <Fact>
+    Sub CatalogueSeriesTicksSurvivePrevious()
+        Wizard.NewApplication()
+        Wizard.Step2("BC3 MXP-N MXP-P")
+        Wizard.Run(Sub() Wizard.Main.btnPrevious.PerformClick())
+        Dim boxes = Wizard.Forms.PneumLoadOrient.ActSelection.Controls.OfType(Of CheckBox)().Where(Function(c) c.Text.StartsWith("MXP"))
+        Assert.Equal({"MXP-N", "MXP-P"}, boxes.Where(Function(c) c.Checked).Select(Function(c) c.Text))
+        Assert.Equal(New Short() {1, 0, 1}, PR.Series.Skip(4).Take(3).ToArray())
     End Sub
 
     <Fact>
