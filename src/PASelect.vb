@@ -81,7 +81,7 @@ Friend Class PASelect
 
             ' The backup is taken after the reset and the screen counters are zeroed, so it holds
             ' start values.
-            PneumStruct.BPR = PneumStruct.PR
+            PneumStruct.BPR = PneumStruct.PR.Copy()
 
             If NumberMotions >= 0 Then ReDim BMD(NumberMotions)
             ' CopyArray gives BMD its own array instead of a reference to MD.

@@ -124,11 +124,13 @@ Friend Class PnMDIForm
 		
 		
 		Exit Sub
-' These defaults apply when Settings.Txt is missing or short. LogoFile and AppDescription are not
-' set here, so they keep any value read before the failure.
+' These defaults apply when Settings.Txt is missing or short. LogoFile and AppDescription are set
+' here only when nothing was read for them, so they keep any value read before the failure.
 L0: 
 		'********FOR SOME REASON cannot find settings. txt file
 		
+		If UserSettings.LogoFile Is Nothing Then UserSettings.LogoFile = ""
+		If UserSettings.AppDescription Is Nothing Then UserSettings.AppDescription = ""
 		UserSettings.Customer = " "
 		UserSettings.DisplayPrice = 1
 		UserSettings.Distributor = " "

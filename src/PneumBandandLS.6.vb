@@ -899,7 +899,7 @@ Partial Module PneumBandandLS
 			End If
 			' A load that ran through leaves the saved-state copies as SavePneumApp does, so
 			' Anychange reports only what changes after opening.
-			BPR = PR
+			BPR = PR.Copy()
 			BMD = CType(VB6.CopyArray(MD), MotionData())
 			BNumberMotions = NumberMotions
 			

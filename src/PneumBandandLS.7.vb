@@ -115,7 +115,7 @@ Partial Module PneumBandandLS
 
             ' Only reached after the file is closed, so the B-prefixed values are set from the
             ' state that was just written.
-            BPR = PR
+            BPR = PR.Copy()
 
             If NumberMotions >= 0 Then
                 ReDim BMD(NumberMotions)

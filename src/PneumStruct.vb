@@ -386,6 +386,21 @@ Module PneumStruct
                 report_error("PneumStruct.FillValues", "Exception", "Exception: " & ex.ToString)
 			End Try
 		End Sub
+
+		''' <summary>
+		''' A copy that holds its own arrays, as assigning a record did in VB6, so a saved-state
+		''' copy keeps its values when the record's arrays change.
+		''' </summary>
+		Function Copy() As PneumaticRecord
+			Copy = Me
+			Copy.CarrierSizing = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(CarrierSizing)
+			Copy.FourPort = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(FourPort)
+			Copy.Proximities = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(Proximities)
+			Copy.ShocksType = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(ShocksType)
+			Copy.ShockQuantity = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(ShockQuantity)
+			Copy.Series = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(Series)
+			Copy.SD = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(SD)
+		End Function
 	End Structure
 
 	Structure SwitchData
@@ -400,6 +415,7 @@ Module PneumStruct
     ''' <summary>
     ''' Records are value types, so BPR = PR copies the scalar fields, but array fields are
     ''' references and both records then share the same arrays until one is re-dimensioned.
+    ''' The saved-state copy is therefore taken with PR.Copy().
     ''' </summary>
     Public BPR As PneumaticRecord
 	Public PR As PneumaticRecord

@@ -174,6 +174,16 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Sub WithoutSettingsTxtTheLogoAndDescriptionAreWrittenEmpty()
+        Using p As New Child(Nothing)
+            p.AcceptDisclaimer()
+            p.Menu(29, 14, 62, 212)                    ' File > Exit
+            Assert.True(p.Ended(20000))
+            Assert.Equal({"""""", """"""}, IO.File.ReadAllLines(p.Folder & "/Settings.Txt").Skip(12).Take(2))
+        End Using
+    End Sub
+
+    <Fact>
     Sub AWrongOrExpiredPasswordIsRefusedAndClearsTheOneHeld()
         KeepingSettings(
             Sub()
@@ -260,7 +270,8 @@ Public Class SettingsTests
 
     ''' <summary>
     ''' The program run as its own process (PnMDIForm_FormClosed ends with End) from a copy of the test
-    ''' folder, on an X server of its own, driven with xdotool; it is killed if still running at the end.
+    ''' folder with the given Settings.Txt (none for Nothing), on an X server of its own, driven with
+    ''' xdotool; it is killed if still running at the end.
     ''' </summary>
     Class Child
         Implements IDisposable
@@ -279,7 +290,7 @@ Public Class SettingsTests
                     IO.File.Copy(file, IO.Path.Combine(Folder, IO.Path.GetFileName(file)))
                 End If
             Next
-            IO.File.WriteAllText(IO.Path.Combine(Folder, "Settings.Txt"), settings)
+            If settings IsNot Nothing Then IO.File.WriteAllText(IO.Path.Combine(Folder, "Settings.Txt"), settings)
             server = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("Xvfb", "-displayfd 1 -screen 0 1280x1024x24") With {.UseShellExecute = False, .RedirectStandardOutput = True})
             display = ":" & server.StandardOutput.ReadLine().Trim()
             Dim start As New Diagnostics.ProcessStartInfo("mono", "PneumSize.exe") With {.UseShellExecute = False, .WorkingDirectory = Folder, .RedirectStandardError = True}
