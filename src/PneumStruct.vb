@@ -392,14 +392,8 @@ Module PneumStruct
 		''' copy keeps its values when the record's arrays change.
 		''' </summary>
 		Function Copy() As PneumaticRecord
-			Copy = Me
-			Copy.CarrierSizing = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(CarrierSizing)
-			Copy.FourPort = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(FourPort)
-			Copy.Proximities = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(Proximities)
-			Copy.ShocksType = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(ShocksType)
-			Copy.ShockQuantity = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(ShockQuantity)
-			Copy.Series = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(Series)
-			Copy.SD = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(SD)
+			' CopyArray gives each structure in the array its own copies of the arrays it holds.
+			Return CType(Microsoft.VisualBasic.Compatibility.VB6.CopyArray(New PneumaticRecord() {Me}), PneumaticRecord())(0)
 		End Function
 	End Structure
 
