@@ -510,10 +510,11 @@ Friend Class AllBasPrf
 
         Try
             MD(Needed).Cap = Val(MaxVel.Text)
-            ' Writing the text raises this handler again with 100, which passes.
-            If Val(MaxVel.Text) > 100 Then
-                MD(Needed).Cap = 100
-                MaxVel.Text = (100).ToString
+            ' The cap is the limit set for the units in use (100 in/s, or 2540 mm/s). Writing the
+            ' text raises this handler again with that limit, which passes.
+            If Val(MaxVel.Text) > MaxVel.MaxValue Then
+                MD(Needed).Cap = MaxVel.MaxValue
+                MaxVel.Text = MaxVel.MaxValue.ToString
             End If
         Catch ex As Exception
             MsgBox("Caught something: AllBasPrf MaxVel_change")

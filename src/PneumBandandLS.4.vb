@@ -249,7 +249,7 @@ Partial Module PneumBandandLS
                     AsInch2 = SA(MatchedActuators).Bore
                     PpPsi = BarstoPSI(MD(nm).Pressure)
                     LsLbs = KilogramtoPound(GetMass(nm))
-                    MsLb = KilogramtoPound(LsLbs) / GsInches
+                    MsLb = LsLbs / GsInches
                     OdInches = MMtoInch(MD(nm).Cap)
                 ElseIf UserSettings.Units = "English" Then
                     AsInch2 = SA(MatchedActuators).Bore

@@ -193,6 +193,22 @@ Public Class ReportStepsTests
     End Sub
 
     <Fact>
+    Sub MetricShockSizingCountsTheLoadsWeightOnce()
+        ' Vertical, 5 kg at 6 bar: the MXP16N's bore gives 118.8 N and the weight 49.0 N.
+        Wizard.NewApplication("Metric")
+        Wizard.Step2("BC2 BC3 BC4 LS MXP-N MXP-P MXP-S", 5, "300")
+        Wizard.AddMotion("200", "1", "5", "6")
+        Wizard.AddMotion("100", "0.5", "0", "6")
+        Wizard.AddDwell("0.5", "0")
+        Wizard.SizeIt("600")
+        Wizard.ToAccessories(Row("MXP16N"))
+        Dim a = Wizard.Forms.PneumAcc
+        Assert.Equal(167.8, LbftoNewton(SelectedSA.SizeShock(5)), 1)
+        Assert.True(a.LightDuty.Enabled)
+        Assert.False(a.TellNoShocks.Visible)
+    End Sub
+
+    <Fact>
     Sub NextIsRefusedUntilTheShocksAreAlignedWithTheLoad()
         ' 20 lb, 3 in above the carrier: the LS06 cushions run over capacity and the stop moment fails.
         ToAccessories("LS06", "20", "3")

@@ -189,6 +189,25 @@ Public Class WizardTests
     End Sub
 
     <Fact>
+    Sub MaxSpeedIsCappedAtTheLimitOfTheUnitsInUse()
+        Dim speeds As New List(Of String)
+        For Each units In {"Metric", "English"}
+            Wizard.NewApplication(units)
+            Wizard.Step2()
+            Dim answer As New Wizard.LoadAnswer("5") With {.Motion = Sub(f)
+                                                                        Dim m = DirectCast(f, AllBasPrf)
+                                                                        m.BySpeed.Checked = True
+                                                                        m.MoveDistance.Text = "10"
+                                                                        m.MaxVel.Text = If(units = "Metric", "300", "150")
+                                                                        speeds.Add(m.MaxVel.Text)
+                                                                    End Sub}
+            Wizard.Run(Sub() Wizard.Forms.AllAdvPrf.AddVel.PerformClick(), AddressOf answer.Answer)
+            speeds.Add(CStr(MD(0).Cap))
+        Next
+        Assert.Equal({"300", "300", "100", "100"}, speeds)
+    End Sub
+
+    <Fact>
     Sub LoadsLandOnTheSegmentAndTheLoadDialogFollowsTheOrientation()
         Wizard.NewApplication()
         Wizard.Step2(orientation:=2)
