@@ -94,16 +94,15 @@ Friend Class AllHDnF
 			Prevent(1).CheckState = CType(MD(WhichSegment).LFD(EditWhichLoad).Supported(1), System.Windows.Forms.CheckState)
 			Prevent(2).CheckState = CType(MD(WhichSegment).LFD(EditWhichLoad).Supported(2), System.Windows.Forms.CheckState)
 			PData = Nothing
-			' EditLoads is cleared so the refill happens once.
-			If EditLoads Then
-				Fx.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(0), "0.00")
-				Fy.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(1), "0.00")
-				Fz.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(2), "0.00")
-				CGfX.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(0), "0.00")
-				CGFY.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(1), "0.00")
-				CGFZ.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(2), "0.00")
-				EditLoads = False
-			End If
+			' The boxes are refilled from the entry, edited or new (its zeros once initialised), and
+			' EditLoads is cleared for the next opening.
+			Fx.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(0), "0.00")
+			Fy.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(1), "0.00")
+			Fz.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(2), "0.00")
+			CGfX.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(0), "0.00")
+			CGFY.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(1), "0.00")
+			CGFZ.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(2), "0.00")
+			EditLoads = False
 			Loading = False
 		Catch ex As Exception
 			report_error("AllHDnF.AllHDnF_Load", "Exception", "Exception: " & ex.ToString)

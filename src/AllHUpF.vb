@@ -150,18 +150,17 @@ Friend Class AllHUpF
 
             ' Labels are translated above, so LangRetrieve must not be called after this line.
             PData = Nothing
-            ' Clearing the flag means a later open of an in-range slot reinitialises it unless
-            ' EditLoads is set again.
-            If EditLoads Then
-                Fx.Text = MD(WhichSegment).LFD(EditWhichLoad).Force(0).ToString
-                Fy.Text = MD(WhichSegment).LFD(EditWhichLoad).Force(1).ToString
-                Fz.Text = MD(WhichSegment).LFD(EditWhichLoad).Force(2).ToString
+            ' The boxes show the entry, edited or new, not what was last typed on this reused
+            ' form. Clearing the flag means a later open of an in-range slot reinitialises it
+            ' unless EditLoads is set again.
+            Fx.Text = MD(WhichSegment).LFD(EditWhichLoad).Force(0).ToString
+            Fy.Text = MD(WhichSegment).LFD(EditWhichLoad).Force(1).ToString
+            Fz.Text = MD(WhichSegment).LFD(EditWhichLoad).Force(2).ToString
 
-                CGfX.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(0), "0.00")
-                CGFY.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(1), "0.00")
-                CGFZ.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(2), "0.00")
-                EditLoads = False
-            End If
+            CGfX.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(0), "0.00")
+            CGFY.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(1), "0.00")
+            CGFZ.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(2), "0.00")
+            EditLoads = False
             Loading = False
         Catch ex As Exception
             report_error("AllHUpF.AllHUpF_Load", "Exception", "Exception: " + ex.ToString)

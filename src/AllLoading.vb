@@ -180,6 +180,8 @@ Friend Class AllLoading
 			NoLoads = False
 			CenterForm(Me)
 			Loads.View = View.Details
+			' The form is reused, so its columns are made again from none at each opening.
+			Loads.Columns.Clear()
             ' need to make views for all angle of incline as the load will effect different forces
             If (UserSettings.Units = "English") Then
                 ' Column keys are looked up by name in Loadloads, so they must stay the same in

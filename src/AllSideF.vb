@@ -100,16 +100,15 @@ Friend Class AllSideF
             Me.Prevent(2).CheckState = MD(WhichSegment).LFD(EditWhichLoad).Supported(2)
             PData = Nothing
 
-			If EditLoads Then
-				Me.Fx.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(0), "0.00")
-				Me.Fy.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(1), "0.00")
-				Me.Fz.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(2), "0.00")
-                Me.CGfX.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(0), "0.00")
-                Me.CGFY.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(1), "0.00")
-                Me.CGFZ.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(2), "0.00")
-                ' The flag is cleared here, so it affects only one opening of the form.
-                EditLoads = False
-			End If
+            ' The boxes show the entry, edited or new, and not what was last typed on this reused
+            ' form; EditLoads is cleared for the next opening.
+            Me.Fx.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(0), "0.00")
+            Me.Fy.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(1), "0.00")
+            Me.Fz.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(2), "0.00")
+            Me.CGfX.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(0), "0.00")
+            Me.CGFY.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(1), "0.00")
+            Me.CGFZ.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(2), "0.00")
+            EditLoads = False
             Loading = False
         Catch ex As Exception
             Call report_error("AllSideF.AllSideF_Load", "Exception", "Exception: " & ex.ToString)

@@ -144,17 +144,15 @@ Friend Class AllVertF
             ' FromWhat above, so the visible one decides the stored value.
             GuidesRod.CheckState = MD(WhichSegment).LFD(EditWhichLoad).Supported(0)
 
-            ' EditLoads asks for the boxes to be refilled from the stored load. It is cleared so
-            ' the refill happens only once per request.
-            If EditLoads = True Then
-                Fx.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(0), "0.00")
-                Fy.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(1), "0.00")
-                Fz.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(2), "0.00")
-                CGfX.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(0), "0.00")
-                CGFY.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(1), "0.00")
-                CGFZ.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(2), "0.00")
-                EditLoads = False
-            End If
+            ' The boxes are refilled from the load, edited or new (its zeros once initialised),
+            ' and EditLoads is cleared for the next opening.
+            Fx.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(0), "0.00")
+            Fy.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(1), "0.00")
+            Fz.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(2), "0.00")
+            CGfX.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(0), "0.00")
+            CGFY.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(1), "0.00")
+            CGFZ.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(2), "0.00")
+            EditLoads = False
 
             Loading = False
 

@@ -236,7 +236,8 @@ Module Common
     Public AppPath As String
     Public listDyn As System.Collections.ArrayList
     Public dynIsClicked As Boolean = False
-    Public PD() As ProfileData
+    ' One slot from the start, as InitializeRecord leaves it, for a file opened before any New.
+    Public PD(0) As ProfileData
     Public MD() As MotionData
     Public BMD() As MotionData
     Public BNumberMotions As Short

@@ -268,7 +268,8 @@ L0:
 					Else
 						NullTest = True
 						
-						CurrentForm.Close()
+						' Nothing is current yet when a file saved at step 2 opens before any screen was shown.
+						If CurrentForm IsNot Nothing Then CurrentForm.Close()
 						CurrentForm = AllAdvPrf
 						WhereAt = 3
 						PR.FurthestScreen = 20

@@ -23,6 +23,8 @@ Partial Module PneumBandandLS
 
             Needed = 0
             NumberMotions = -1
+            ' Nor the catalogue ticks of the one before: step 2 shows them all ticked again.
+            dynIsClicked = False
 
             PneumStruct.PR.NumberSwitches = -1
 

@@ -35,6 +35,8 @@ Partial Module PneumBandandLS
 
 
             SelectedSA.Initialize()
+			' The opened file's step 2 starts from every catalogue box ticked, not the ticks of the application before.
+			dynIsClicked = False
 			AllAdvPrf.PrData.View = System.Windows.Forms.View.Details
 			' Widths are given in twips and converted to pixels; at 96 DPI, 900 twips is 60
 			' pixels.

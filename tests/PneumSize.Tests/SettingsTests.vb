@@ -150,7 +150,7 @@ Public Class SettingsTests
     ' ---- Rules the settings rest on ----
 
     ''' <summary>Settings.Txt as a user who chose euros, 10 actuators and typed an old password left it.</summary>
-    Shared ReadOnly StoredSettings As String = String.Join(vbLf, {""" """, "1", """ """, "1.35", "0", "10", """English""", """Euros""", "1", """ """, "0", """English""", """""", """""", """W123C5Q""", ""})
+    Friend Shared ReadOnly StoredSettings As String = String.Join(vbLf, {""" """, "1", """ """, "1.35", "0", "10", """English""", """Euros""", "1", """ """, "0", """English""", """""", """""", """W123C5Q""", ""})
 
     <Fact>
     Sub ExitAsksToSaveOnlyAfterTheApplicationChanged()
@@ -281,7 +281,8 @@ Public Class SettingsTests
         Public ReadOnly Folder As String
         Public Main As String
 
-        Sub New(ByVal settings As String)
+        ''' <summary>Starts the program in a fresh folder with the settings given, and with application on its command line.</summary>
+        Sub New(ByVal settings As String, Optional ByVal application As String = "")
             Folder = IO.Path.Combine(IO.Path.GetTempPath(), "pneumsize-exit-" & Guid.NewGuid().ToString("N"))
             IO.Directory.CreateDirectory(Folder)
             Dim here = AppDomain.CurrentDomain.BaseDirectory
@@ -293,7 +294,7 @@ Public Class SettingsTests
             If settings IsNot Nothing Then IO.File.WriteAllText(IO.Path.Combine(Folder, "Settings.Txt"), settings)
             server = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("Xvfb", "-displayfd 1 -screen 0 1280x1024x24") With {.UseShellExecute = False, .RedirectStandardOutput = True})
             display = ":" & server.StandardOutput.ReadLine().Trim()
-            Dim start As New Diagnostics.ProcessStartInfo("mono", "PneumSize.exe") With {.UseShellExecute = False, .WorkingDirectory = Folder, .RedirectStandardError = True}
+            Dim start As New Diagnostics.ProcessStartInfo("mono", ("PneumSize.exe " & application).Trim()) With {.UseShellExecute = False, .WorkingDirectory = Folder, .RedirectStandardError = True}
             start.EnvironmentVariables("DISPLAY") = display
             start.EnvironmentVariables("MONO_IOMAP") = "all"
             program = Diagnostics.Process.Start(start)

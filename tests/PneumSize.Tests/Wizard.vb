@@ -121,6 +121,26 @@ Friend Module Wizard
         Return Run(Sub() Forms.AllAdvPrf.AddVel.PerformClick(), AddressOf answer.Answer)
     End Function
 
+    ''' <summary>
+    ''' Add Motion on step 3, 10 in in 1 s; in AllLoading, loads clicks its buttons, then Done. Each
+    ''' force dialog those open goes to force, then Done.
+    ''' </summary>
+    Sub AddMotionWithForces(ByVal loads As Action(Of PneumSize.AllLoading), ByVal force As Action(Of Form))
+        Run(Sub() Forms.AllAdvPrf.AddVel.PerformClick(),
+            Sub(f)
+                If TypeOf f Is PneumSize.AllBasPrf Then
+                    Move("10", "1")(f)
+                    CType(f, PneumSize.AllBasPrf).Done.PerformClick()
+                ElseIf TypeOf f Is PneumSize.AllLoading Then
+                    loads(CType(f, PneumSize.AllLoading))
+                    CType(f, PneumSize.AllLoading).Done.PerformClick()
+                Else
+                    force(f)
+                    CType(Find(f, "Done"), Button).PerformClick()
+                End If
+            End Sub)
+    End Sub
+
     ''' <summary>Add Dwell on step 3: the time typed in AllDwell, Done, then the loads as AddMotion.</summary>
     Function AddDwell(ByVal time As String, Optional ByVal load As String = "5") As List(Of String)
         Dim answer As New LoadAnswer(load) With {.Dwell = time}

@@ -124,30 +124,22 @@ Public Class WizardTests
             Wizard.Step2(orientation:=orientation)
             Dim shown As New List(Of String)
             Dim editing = False
-            Wizard.Run(Sub() Wizard.Forms.AllAdvPrf.AddVel.PerformClick(),
-                       Sub(f)
-                           If TypeOf f Is AllBasPrf Then
-                               Wizard.Move("10", "1")(f)
-                               CType(f, AllBasPrf).Done.PerformClick()
-                           ElseIf TypeOf f Is AllLoading Then
-                               Dim l = CType(f, AllLoading)
-                               l.AddForce.PerformClick()
-                               l.Loads.Items(0).Focused = True
-                               editing = True
-                               l.EditIt.PerformClick()
-                               l.Done.PerformClick()
-                           Else
-                               Dim boxes = {"Fx", "Fy", "Fz"}.Select(Function(n) Wizard.Find(f, n)).ToList()
-                               If editing Then
-                                   shown.AddRange(boxes.Select(Function(b) b.Text))
-                               Else
-                                   boxes(0).Text = "5"
-                                   boxes(1).Text = "3"
-                                   boxes(2).Text = "8"
-                               End If
-                               CType(Wizard.Find(f, "Done"), Button).PerformClick()
-                           End If
-                       End Sub)
+            Wizard.AddMotionWithForces(Sub(l)
+                                           l.AddForce.PerformClick()
+                                           l.Loads.Items(0).Focused = True
+                                           editing = True
+                                           l.EditIt.PerformClick()
+                                       End Sub,
+                                       Sub(f)
+                                           Dim boxes = {"Fx", "Fy", "Fz"}.Select(Function(n) Wizard.Find(f, n)).ToList()
+                                           If editing Then
+                                               shown.AddRange(boxes.Select(Function(b) b.Text))
+                                           Else
+                                               boxes(0).Text = "5"
+                                               boxes(1).Text = "3"
+                                               boxes(2).Text = "8"
+                                           End If
+                                       End Sub)
             Assert.Equal({"5.00", "3.00", "8.00"}, shown)
             Assert.Equal({5.0!, 3.0!, 8.0!}, MD(0).LFD(0).Force)
         Next
@@ -186,6 +178,58 @@ Public Class WizardTests
         Dim boxes = Wizard.Forms.PneumLoadOrient.ActSelection.Controls.OfType(Of CheckBox)().Where(Function(c) c.Text.StartsWith("MXP"))
         Assert.Equal({"MXP-N", "MXP-P"}, boxes.Where(Function(c) c.Checked).Select(Function(c) c.Text))
         Assert.Equal(New Short() {1, 0, 1}, PR.Series.Skip(4).Take(3).ToArray())
+    End Sub
+
+    <Fact>
+    Sub ANewApplicationTicksEveryCatalogueSeriesAgain()
+        Wizard.NewApplication()
+        Wizard.Step2("BC3 MXP-N MXP-P")
+        Wizard.NewApplication()
+        Dim boxes = Wizard.Forms.PneumLoadOrient.ActSelection.Controls.OfType(Of CheckBox)().Where(Function(c) c.Text.StartsWith("MXP"))
+        Assert.Equal({"MXP-N", "MXP-P", "MXP-S"}, boxes.Where(Function(c) c.Checked).Select(Function(c) c.Text).OrderBy(Function(t) t))
+        Assert.Equal(New Short() {1, 1, 1}, PR.Series.Skip(4).Take(3).ToArray())
+    End Sub
+
+    <Fact>
+    Sub ASecondNewForceStartsFromZeroAndKeepsWhatIsTyped()
+        For Each orientation In {1, 2, 3, 5}
+            Wizard.NewApplication()
+            Wizard.Step2(orientation:=orientation)
+            Dim shown As New List(Of String)
+            Dim forces = 0
+            Wizard.AddMotionWithForces(Sub(l)
+                                           l.AddForce.PerformClick()
+                                           l.AddForce.PerformClick()
+                                       End Sub,
+                                       Sub(f)
+                                           forces += 1
+                                           If forces = 2 Then shown.AddRange({"Fx", "Fy", "Fz", "CGfX", "CGFY", "CGFZ"}.Select(Function(n) Wizard.Find(f, n).Text))
+                                           Wizard.Find(f, If(forces = 1, "Fx", "Fy")).Text = "7"
+                                       End Sub)
+            Assert.Equal(6, shown.Count)
+            Assert.All(shown, Sub(t) Assert.Equal(0.0, Val(t)))
+            Assert.Equal(1, MD(0).NumberLoads)
+            Assert.Equal({0.0!, 7.0!, 0.0!}, MD(0).LFD(1).Force)
+        Next
+    End Sub
+
+    <Fact>
+    Sub LoadsAndForcesShowsOneSetOfColumnsAtEachOpening()
+        Dim counts As New List(Of Integer)
+        Wizard.NewApplication()
+        Wizard.Step2()
+        Wizard.AddMotionWithForces(Sub(l)
+                                       counts.Add(l.Loads.Columns.Count)
+                                       l.AddForce.PerformClick()
+                                   End Sub, Sub(f) Wizard.Find(f, "Fx").Text = "5")
+        Dim p = Wizard.Forms.AllAdvPrf
+        p.PrData.Items(0).Selected = True
+        Wizard.Click(p.PrData)
+        Wizard.Run(Sub() p.EditLoad.PerformClick(), Sub(f)
+                                                        counts.Add(CType(f, AllLoading).Loads.Columns.Count)
+                                                        CType(f, AllLoading).Done.PerformClick()
+                                                    End Sub)
+        Assert.Equal({9, 9}, counts)
     End Sub
 
     <Fact>
