@@ -67,16 +67,7 @@ Friend Class AllHDnF
 			Next 
 			
 			PR.Incline = 0
-			If EditWhichLoad <= MD(WhichSegment).NumberLoads Then
-				' Setting these texts fires the TextChanged handlers, which parse them back into
-				' Force and COG. A stored 1.234 therefore comes back as 1.23.
-				Fx.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(0), "0.00")
-				Fy.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(1), "0.00")
-				Fz.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(2), "0.00")
-				CGfX.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(0), "0.00")
-				CGFY.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(1), "0.00")
-				CGFZ.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(2), "0.00")
-			Else
+			If EditWhichLoad > MD(WhichSegment).NumberLoads Then
 				' A new entry grows LFD up to EditWhichLoad, keeping earlier entries. For example,
 				' with NumberLoads 2 and EditWhichLoad 3, LFD becomes 0..3 and NumberLoads becomes
 				' 3.
@@ -95,7 +86,9 @@ Friend Class AllHDnF
 			Prevent(2).CheckState = CType(MD(WhichSegment).LFD(EditWhichLoad).Supported(2), System.Windows.Forms.CheckState)
 			PData = Nothing
 			' The boxes are refilled from the entry, edited or new (its zeros once initialised), and
-			' EditLoads is cleared for the next opening.
+			' EditLoads is cleared for the next opening. Setting these texts fires the TextChanged
+			' handlers, which parse them back into Force and COG. A stored 1.234 therefore comes
+			' back as 1.23.
 			Fx.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(0), "0.00")
 			Fy.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(1), "0.00")
 			Fz.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(2), "0.00")

@@ -108,22 +108,12 @@ Friend Class AllHUpF
                 ForceUnit(index).Text = User.Force
             Next
 
-            'get existing info and put it in text boxes
+            'get existing info; the text boxes are filled from it below
             If EditWhichLoad <= MD(WhichSegment).NumberLoads Then
                 If Not EditLoads Then
                     ReDim Preserve MD(WhichSegment).LFD(EditWhichLoad)
                     MD(WhichSegment).LFD(EditWhichLoad).Initialize()
                 End If
-                Fx.Text = MD(WhichSegment).LFD(EditWhichLoad).Force(0).ToString
-                Fy.Text = MD(WhichSegment).LFD(EditWhichLoad).Force(1).ToString
-                Fz.Text = MD(WhichSegment).LFD(EditWhichLoad).Force(2).ToString
-
-                ' Setting Text fires CGfX_TextChanged, which parses the value back. A stored 1.236
-                ' becomes "1.24" and is saved again as 1.24, so opening the dialog rounds the
-                ' centre of gravity to two decimals.
-                CGfX.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(0), "0.00")
-                CGFY.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(1), "0.00")
-                CGFZ.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(2), "0.00")
             Else
                 ' This is a new slot past the end. NumberLoads becomes its index, so NumberLoads
                 ' stays the highest used index of LFD.
@@ -157,6 +147,9 @@ Friend Class AllHUpF
             Fy.Text = MD(WhichSegment).LFD(EditWhichLoad).Force(1).ToString
             Fz.Text = MD(WhichSegment).LFD(EditWhichLoad).Force(2).ToString
 
+            ' Setting Text fires CGfX_TextChanged, which parses the value back. A stored 1.236
+            ' becomes "1.24" and is saved again as 1.24, so opening the dialog rounds the
+            ' centre of gravity to two decimals.
             CGfX.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(0), "0.00")
             CGFY.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(1), "0.00")
             CGFZ.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(2), "0.00")

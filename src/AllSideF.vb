@@ -71,18 +71,7 @@ Friend Class AllSideF
                 Me.ForceUnit(i).Text = User.Force
             Next
             PR.Incline = 0.0F
-            If EditWhichLoad <= MD(WhichSegment).NumberLoads Then
-                ' Setting the text fires the matching TextChanged handler, which parses the
-                ' rounded text back into the record. Opening the form therefore rounds stored
-                ' values to two decimals, e.g. a force of 1.234 is shown as "1.23" and saved back
-                ' as 1.23.
-                Me.Fx.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(0), "0.00")
-                Me.Fy.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(1), "0.00")
-                Me.Fz.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(2), "0.00")
-                Me.CGfX.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(0), "0.00")
-                Me.CGFY.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(1), "0.00")
-                Me.CGFZ.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(2), "0.00")
-            Else
+            If EditWhichLoad > MD(WhichSegment).NumberLoads Then
                 ' The load index is past the end, so the segment's list is grown to reach it.
                 ' ReDim Preserve keeps the existing entries.
                 MD(WhichSegment).NumberLoads = EditWhichLoad
@@ -101,7 +90,10 @@ Friend Class AllSideF
             PData = Nothing
 
             ' The boxes show the entry, edited or new, and not what was last typed on this reused
-            ' form; EditLoads is cleared for the next opening.
+            ' form; EditLoads is cleared for the next opening. Setting the text fires the matching
+            ' TextChanged handler, which parses the rounded text back into the record. Opening the
+            ' form therefore rounds stored values to two decimals, e.g. a force of 1.234 is shown
+            ' as "1.23" and saved back as 1.23.
             Me.Fx.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(0), "0.00")
             Me.Fy.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(1), "0.00")
             Me.Fz.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(2), "0.00")

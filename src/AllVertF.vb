@@ -109,15 +109,6 @@ Friend Class AllVertF
             ' Preserve keeps the earlier loads, and the new entry starts with IsLoad False.
             If EditWhichLoad <= MD(WhichSegment).NumberLoads Then
                 If Not EditLoads Then MD(WhichSegment).LFD(EditWhichLoad).Initialize()
-                ' Setting Text fires the TextChanged handlers, which parse the shown text back
-                ' into the load. Because of the "0.00" format, a stored force of 1.234 is written
-                ' back as 1.23.
-                Fx.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(0), "0.00")
-                Fy.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(1), "0.00")
-                Fz.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(2), "0.00")
-                CGfX.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(0), "0.00")
-                CGFY.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(1), "0.00")
-                CGFZ.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).COG(2), "0.00")
             Else
                 MD(WhichSegment).NumberLoads = EditWhichLoad
                 ReDim Preserve MD(WhichSegment).LFD(EditWhichLoad)
@@ -145,7 +136,9 @@ Friend Class AllVertF
             GuidesRod.CheckState = MD(WhichSegment).LFD(EditWhichLoad).Supported(0)
 
             ' The boxes are refilled from the load, edited or new (its zeros once initialised),
-            ' and EditLoads is cleared for the next opening.
+            ' and EditLoads is cleared for the next opening. Setting Text fires the TextChanged
+            ' handlers, which parse the shown text back into the load. Because of the "0.00"
+            ' format, a stored force of 1.234 is written back as 1.23.
             Fx.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(0), "0.00")
             Fy.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(1), "0.00")
             Fz.Text = VB6.Format(MD(WhichSegment).LFD(EditWhichLoad).Force(2), "0.00")
