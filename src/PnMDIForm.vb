@@ -292,7 +292,7 @@ L0:
 						tempmotion = MsgBox(FailedMessages(37))
 						
 					ElseIf (PR.Cycles = 0) Then 
-						MsgBox("Number of Cycles must be greater than zero")
+						MsgBox(FailedMessages(65))
 					ElseIf WhereAt = 10000 Then 
 						tempmotion = MsgBox(FailedMessages(38))
 					ElseIf WhereAt = 100000 Then 
@@ -1055,6 +1055,79 @@ ErrorHandler:
 			
 			If UserSettings.Language = "French" Then
 				'******FRENCH TRANSLATIONS********************************************
+				FailedMessages(0) = "Échec du facteur combiné charge et moment  "
+				FailedMessages(1) = "Échec de l'adaptation d'inertie. "
+				FailedMessages(2) = "Échec : la vitesse maximale ne peut pas dépasser 100 po/s (ou 2540 mm/s)"
+				FailedMessages(3) = "Échec. Couple de crête dépassé.  "
+				FailedMessages(4) = "Échec. Couple continu dépassé trop longtemps.  "
+				FailedMessages(5) = "Échec de la marge de couple.  "
+				FailedMessages(6) = "Échec de la vitesse linéaire maximale de la courroie.  "
+				FailedMessages(7) = "Échec de la poussée maximale de la courroie.  "
+				FailedMessages(8) = "Échec. Réaction des paliers dépassée."
+				FailedMessages(9) = "Échec. Facteur PV des paliers au-delà du maximum. "
+				FailedMessages(10) = "Échec. Flèche supérieure à celle requise. "
+				FailedMessages(11) = "Échec de la charge.  Charge non supportée "
+				FailedMessages(12) = "Échec de la vitesse linéaire critique de la vis.  "
+				FailedMessages(13) = "Échec de la poussée maximale de la vis.  "
+				FailedMessages(14) = "Échec. Défaillance PV de l'écrou.  "
+				
+				FailedMessages(15) = " Échec de la force en Y"
+				FailedMessages(16) = " Échec de la force en Z"
+				FailedMessages(17) = " Échec du moment en X"
+				FailedMessages(18) = " Échec du moment en Y"
+				FailedMessages(19) = " Échec du moment en Z"
+				
+				FailedMessages(20) = "Échec du facteur combiné des charges  "
+				FailedMessages(21) = "Échec du facteur combiné des moments  "
+				
+				FailedMessages(22) = "Un vérin à courroie ne peut pas dépasser un angle de 45 degrés, contactez Fenlenex"
+				FailedMessages(23) = "La distance entre les chariots est inférieure au minimum"
+				FailedMessages(24) = "Échec de la longueur de course"
+				
+				FailedMessages(25) = "Voulez-vous enregistrer votre application ?"
+				FailedMessages(26) = "Commencer une nouvelle application ?"
+				FailedMessages(27) = "Le mot de passe n'est pas valide"
+				FailedMessages(28) = "Veuillez entrer le mot de passe"
+				FailedMessages(29) = "Désolé, nous n'avons pas pu travailler avec vous"
+				FailedMessages(30) = "Si vous revenez en arrière, toutes les informations de l'application en cours seront perdues."
+				FailedMessages(31) = "Voulez-vous quand même revenir en arrière ?"
+				
+				FailedMessages(32) = "Au moins une série de vérins doit être sélectionnée"
+				FailedMessages(33) = "Une orientation doit être sélectionnée et la course doit être supérieure à 0"
+				FailedMessages(34) = "La vitesse finale précédente doit être 0"
+				
+				FailedMessages(35) = "Un temps d'arrêt ne peut pas être de 0"
+				FailedMessages(36) = "Appliquer les réglages par défaut à l'application en cours"
+				FailedMessages(37) = "Il faut entrer un profil en ajoutant un profil ou un segment"
+				FailedMessages(38) = "Erreurs dans le profil : cherchez les points d'exclamation dans la colonne Erreur"
+				FailedMessages(39) = "Presque toute la longueur de course est utilisée."
+				FailedMessages(40) = " Il ne restera pas de course pour les détecteurs, est-ce acceptable ? "
+				FailedMessages(41) = "Sinon, commandez une course plus longue ou raccourcissez les mouvements."
+				FailedMessages(42) = "Fenlenex recommande une marge de 0,5 pouce (12 mm) aux deux extrémités pour les détecteurs"
+				FailedMessages(43) = "Il faut sélectionner un segment"
+				FailedMessages(44) = "Course dépassée au mouvement"
+				FailedMessages(45) = "La vitesse finale ne peut pas commencer positive et finir négative, ni l'inverse, au mouvement ; le déplacement n'est pas valide"
+				FailedMessages(46) = "Confirmer la suppression de tous les mouvements sélectionnés"
+				FailedMessages(47) = "Confirmer l'insertion avant les segments sélectionnés"
+				FailedMessages(48) = "Décomposer les profils en surbrillance"
+				FailedMessages(49) = "Les vitesses initiale et finale des segments copiés ou coupés doivent correspondre à l'endroit où ils seront placés"
+				FailedMessages(50) = "Fenlenex ne propose aucun produit standard dans cette configuration"
+				FailedMessages(51) = "Aucun vérin ne correspond aux critères donnés"
+				FailedMessages(52) = "Le logiciel ou les critères de sélection ont changé, le vérin sélectionné dans l'application chargée"
+				FailedMessages(53) = "n'est pas le même que le vérin à la même position dans la liste."
+				FailedMessages(54) = "Il faut sélectionner un vérin correspondant"
+				FailedMessages(55) = "Il faut sélectionner un vérin"
+				
+				FailedMessages(56) = " La distance du mouvement ne peut pas être 0"
+				FailedMessages(57) = "La durée du mouvement ne peut pas être 0"
+				FailedMessages(58) = "Le temps d'accélération/décélération ne peut pas être 0 ni égal à la durée du mouvement"
+				FailedMessages(59) = "La vitesse maximale ne peut pas être 0"
+				FailedMessages(60) = "La distance à vitesse constante ne peut pas être 0 ni égale à la distance du mouvement"
+				FailedMessages(61) = "Il faut sélectionner un type de moteur pour chaque axe sauf le premier si un contrôleur SSC pour plus d'un axe est sélectionné"
+				FailedMessages(62) = "Il faut au moins une charge ou une force"
+				FailedMessages(63) = "Entraxe des chariots en pouces"
+				FailedMessages(64) = "La pression doit être supérieure à 0"
+				FailedMessages(65) = "Le nombre de cycles doit être supérieur à 0"
 			Else
 				'Failed Messages for load combination and moment of inertia in front of English translation
 				FailedMessages(0) = "Failed Load and Moment Combination Factor  "

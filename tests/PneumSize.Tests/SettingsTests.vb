@@ -115,6 +115,23 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Sub FrenchMessageBoxesAskAndRefuseInFrench()
+        KeepingSettings(
+            Sub()
+                PneumSize.UserSettings.Language = "French"
+                Wizard.Main.LoadLanguages()
+                Assert.Contains("Commencer une nouvelle application ?", Wizard.NewApplication())
+                Wizard.Step2()
+                Dim seen = Wizard.SizeIt()
+                seen.AddRange(Wizard.AddDwell("0"))
+                Wizard.AddMotion("10", "1")
+                seen.AddRange(Wizard.SizeIt("0"))
+                Assert.Equal({"Il faut entrer un profil en ajoutant un profil ou un segment",
+                              "Un temps d'arrêt ne peut pas être de 0", "Le nombre de cycles doit être supérieur à 0"}, seen)
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub Job17_AboutShowsTheVersion()
         Wizard.Start()
         Dim seen As New List(Of String)

@@ -66,7 +66,7 @@ Public Class WizardTests
         Assert.Equal(0.5!, MD(1).DwellTime)
         Assert.True(p.PrData.Items.Count >= 2)
         Assert.NotEmpty(p.ZedGraphControl1.GraphPane.CurveList)
-        Assert.Equal({"Number of Cycles must be greater than zero"}, Wizard.SizeIt("0"))
+        Assert.Equal({FailedMessages(65)}, Wizard.SizeIt("0"))
         Assert.Equal(3, WhereAt)
     End Sub
 
