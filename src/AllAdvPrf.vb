@@ -60,7 +60,7 @@ Friend Class AllAdvPrf
                     Dim msg As Short
                     msg = MsgBox(FailedMessages(38))
                 Else
-                    If CDbl(NumberCycles.Value) <= 0 Then
+                    If PR.Cycles <= 0 Then
                         Dim msg As Short
                         msg = MsgBox(FailedMessages(65), MsgBoxStyle.OKOnly)
                     Else
@@ -922,9 +922,10 @@ Friend Class AllAdvPrf
             Dim dummy3 As New PointPairList
 
             Dim myGraphPane As GraphPane = Me.ZedGraphControl1.GraphPane
-            ' Only the selection boxes are cleared here, not the curves. The edit commands clear
-            ' CurveList before calling.
+            ' The selection boxes and the curves are both cleared here, so each call redraws
+            ' from PD(0).
             myGraphPane.GraphObjList.Clear()
+            myGraphPane.CurveList.Clear()
 
             For iseries = 0 To PD(0).Numpoints - 1
 
@@ -932,7 +933,7 @@ Friend Class AllAdvPrf
                 ' peak, and is drawn blue. Any other pair is drawn red.
                 If PD(0).Velocitydata(iseries) = PD(0).Velocitydata(iseries + 1) Then
 
-                    TimeData.Clear()
+                    TimeData = New PointPairList
 
                     TimeData.Add(PD(0).Timedata(iseries), PD(0).Velocitydata(iseries))
                     TimeData.Add(PD(0).Timedata(iseries + 1), PD(0).Velocitydata(iseries + 1))
@@ -952,6 +953,7 @@ Friend Class AllAdvPrf
 
                 Else
 
+                    AccelerationData = New PointPairList
                     AccelerationData.Add(PD(0).Timedata(iseries), PD(0).Velocitydata(iseries))
                     AccelerationData.Add(PD(0).Timedata(iseries + 1), PD(0).Velocitydata(iseries + 1))
 
@@ -1095,10 +1097,12 @@ Friend Class AllAdvPrf
                     If PD(0).WhatSeries(iseries) = (eventArgs.series - 1) / 2 Then
 
                         PrData.Items(iseries - 1).Selected = False
-                        indexx = CInt(iseries - 100)
-                        GotOne = True
+                        indexx = CInt(iseries - 1)
+                        MD(PD(0).WhatSeries(iseries)).SelSegs = False
+                        GotOne = False
 
                         PrData_Click(PrData, New System.EventArgs())
+                        RefreshLines()
 
                         PrData.Focus()
 
@@ -1192,10 +1196,10 @@ Friend Class AllAdvPrf
 
                 PrData.FocusedItem = Nothing
 
-                ' The clicked point's entry is selected. Entries of other points up to Numpoints -
-                ' 1 are cleared.
+                ' The clicked point's entry is selected. Entries of other points up to Numpoints
+                ' are cleared.
                 MD(PD(0).WhatSeries(WhichI)).SelSegs = True
-                For On1 = 1 To PD(0).Numpoints - 1
+                For On1 = 1 To PD(0).Numpoints
                     If PD(0).WhatSeries(WhichI) <> PD(0).WhatSeries(On1) Then
                         MD(PD(0).WhatSeries(On1)).SelSegs = False
                     End If
@@ -1395,17 +1399,20 @@ Friend Class AllAdvPrf
             Dim On1, movedfirst, ON2 As Short
             Dim dummy1 As MotionData
             Dim Too As Short
+            Dim Added, NextPt As Short
             ReDim dummy1.LFD(100)
             dummy1.LFD.Initialize()
             On1 = MsgBox(FailedMessages(48), MsgBoxStyle.OKCancel)
 
 
             If On1 = vbOK Then
-                For On1 = 0 To NumberMotions
+                NextPt = 1
+                On1 = 0
+                Do While On1 <= NumberMotions
                     If MD(On1).IsProfile And MD(On1).SelSegs Then
-                        ' Method 1 splits into two entries and any other method into three. Too
-                        ' holds that count.
-                        If MD(On1).Method = 1 Then
+                        ' Methods 0 and 1 split into two entries and any other method into three.
+                        ' Too holds that count.
+                        If MD(On1).Method = 1 Or MD(On1).Method = 0 Then
                             NumberMotions = CShort(NumberMotions + 1)
                             Too = 2
                         Else
@@ -1423,11 +1430,12 @@ Friend Class AllAdvPrf
                         Next movedfirst
 
                         dummy1 = MD(On1)
-                        ON2 = 1
-                        ' Finds the first PD(0) point tagged with this entry. The pieces are cut
+                        ON2 = NextPt
+                        ' Finds the first PD(0) point after the pieces already cut that is tagged
+                        ' with this entry's index from before the splits. The pieces are cut
                         ' from PD(0) as the last LoadProfile built it, so that profile must match
                         ' the current entries.
-                        Do While PD(0).WhatSeries(ON2) <> On1
+                        Do While PD(0).WhatSeries(ON2) <> On1 - Added
                             ON2 = CShort(ON2 + 1)
                         Loop
                         MD(On1).Limiter = 2
@@ -1442,7 +1450,7 @@ Friend Class AllAdvPrf
                         MD(On1).DistTraveled = CSng(0.5 * MD(On1).TotalTime * (PD(0).Velocitydata(ON2 - 1) + MD(On1).FinalVel))
                         PD(0).WhatSeries(ON2) = On1
                         ON2 = CShort(ON2 + 1)
-                        ' On1 moves on with each piece, so the For loop resumes after the new
+                        ' On1 moves on with each piece, so the loop resumes after the new
                         ' entries.
                         On1 = CShort(On1 + 1)
                         MD(On1) = dummy1
@@ -1453,7 +1461,7 @@ Friend Class AllAdvPrf
                         MD(On1).MaxAccel = (MD(On1).FinalVel - PD(0).Velocitydata(ON2 - 1)) / MD(On1).TotalTime
                         MD(On1).DistTraveled = CSng(0.5 * MD(On1).TotalTime * (PD(0).Velocitydata(ON2 - 1) + MD(On1).FinalVel))
                         PD(0).WhatSeries(ON2) = On1
-                        If dummy1.Method <> 1 Then
+                        If dummy1.Method <> 1 And dummy1.Method <> 0 Then
                             ON2 = CShort(ON2 + 1)
                             On1 = CShort(On1 + 1)
                             MD(On1) = dummy1
@@ -1466,8 +1474,11 @@ Friend Class AllAdvPrf
                             PD(0).WhatSeries(ON2) = On1
 
                         End If
+                        Added = CShort(Added + Too - 1)
+                        NextPt = CShort(ON2 + 1)
                     End If
-                Next On1
+                    On1 = CShort(On1 + 1)
+                Loop
                 PrData.FocusedItem = Nothing
 
                 ' Selection is cleared on every entry, the pieces included, before the reload.
@@ -1672,6 +1683,9 @@ Friend Class AllAdvPrf
 
                 End If
             Next Daycount
+            If PD(0).Numpoints > 0 Then
+                PrData.Items(PD(0).Numpoints - 1).Selected = MD(PD(0).WhatSeries(PD(0).Numpoints)).SelSegs
+            End If
 
             DrawGraph()
 
@@ -1779,7 +1793,7 @@ Friend Class AllAdvPrf
 
             myPane.Title.Text = "Actuator Motion Data"
             myPane.XAxis.Title.Text = "Time (s)"
-            myPane.YAxis.Title.Text = "Velocity (m/s)"
+            myPane.YAxis.Title.Text = "Velocity (" & User.Velocity & ")"
             myPane.Legend.IsVisible = False
 
             myPane.Chart.Fill = New Fill(Color.White, Color.FromArgb(220, 220, 255), 45.0F)
