@@ -70,7 +70,7 @@ Friend Class AllHUpF
                 Prevent(1).Text = PData.LangRetrieve(253) 'PreventMy
                 Prevent(2).Text = PData.LangRetrieve(254) 'PreventMz
                 'Form
-                AllHDnF.Text = PData.LangRetrieve(144) 'Define Hold Down Loads
+                Me.Text = PData.LangRetrieve(144) 'Define Hold Down Loads
             End If
 
             If FromWhat = 1 Then
@@ -111,7 +111,7 @@ Friend Class AllHUpF
             'get existing info; the text boxes are filled from it below
             If EditWhichLoad <= MD(WhichSegment).NumberLoads Then
                 If Not EditLoads Then
-                    ReDim Preserve MD(WhichSegment).LFD(EditWhichLoad)
+                    If UBound(MD(WhichSegment).LFD) < EditWhichLoad Then ReDim Preserve MD(WhichSegment).LFD(EditWhichLoad)
                     MD(WhichSegment).LFD(EditWhichLoad).Initialize()
                 End If
             Else
