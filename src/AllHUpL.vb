@@ -128,9 +128,8 @@ Partial Friend Class AllHUpL
                     CGY.Text = CStr(.COG(1))
                     CGZ.Text = CStr(.COG(2))
                     Load_Renamed.Text = CStr(.ActLoad)
-                    ' Opening an existing load always resets its share to 100 percent. The box
-                    ' below then shows that value, not whatever was stored before.
-                    .PercentLoad = 100.0!
+                    ' Opening an existing load keeps its stored share. The box filled below then
+                    ' shows that stored value.
                 End With
             Else
                 MD(WhichSegment).NumberLoads = EditWhichLoad
@@ -246,7 +245,7 @@ Partial Friend Class AllHUpL
         Try
             ' The text is compared to 100 as a number, so values above 100 are refused and
             ' replaced.
-            If PercentLoad.Text > 100 Then
+            If Val(PercentLoad.Text) > 100 Then
                 MsgBox("Percent Load can not be greater than 100%")
                 ' Assigning Text raises this handler again with "100", which passes the check and
                 ' is stored. The outer call then stores 100 once more.
