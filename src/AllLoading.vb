@@ -75,7 +75,7 @@ Friend Class AllLoading
 			
 			' delete a force or general load
 			If MD(WhichSegment).NumberLoads >= 0 Then
-				If Loads.FocusedItem.Index <> -1 Then
+				If Loads.FocusedItem IsNot Nothing AndAlso Loads.FocusedItem.Index <> -1 Then
 					For i = 0 To MD(WhichSegment).NumberLoads - 1
 						If i = Loads.FocusedItem.Index Then
 							ToEnd = True
@@ -125,7 +125,7 @@ Friend Class AllLoading
 		Try
 			
 			' edit a force or general load
-            If MD(WhichSegment).NumberLoads >= 0 AndAlso Loads.FocusedItem.Index <> -1 Then
+            If MD(WhichSegment).NumberLoads >= 0 AndAlso Loads.FocusedItem IsNot Nothing AndAlso Loads.FocusedItem.Index <> -1 Then
 				' The row index is used as the LFD index, which holds because Loadloads lists
 				' entries in LFD order.
 				EditWhichLoad = Loads.FocusedItem.Index
