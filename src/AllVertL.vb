@@ -143,7 +143,7 @@ Friend Class AllVertL
 	Private Sub GuidesRod_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles GuidesRod.CheckStateChanged
         Try
             'makes calculations in the structure of answers from this form
-            MD(WhichSegment).LFD(EditWhichLoad).Supported(0) = GuidesRod.CheckState
+            Prevent(0).CheckState = GuidesRod.CheckState
         Catch excep As Exception
             report_error("AllvertL.GuidesRod_CheckStateChanged", "Exception", "Exception: " & excep.ToString)
         End Try
