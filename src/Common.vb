@@ -270,7 +270,7 @@ Module Common
 
     Public Function PSItoBars(ByVal PSI As Single) As Single
         Try
-            Return CType(PSI * 0.06804, Single)
+            Return CType(PSI * 0.0689476, Single)
         Catch ex As Exception
             Common.report_error("Common.PSItoBars", "Exception", "Exception: " & ex.ToString)
         End Try
@@ -848,8 +848,8 @@ Module Common
                 Graph.xintercept = CType(Graph.wsizey / 2, Integer)
             End If
 
-            Graph.scalex = Scale(Graph.rangex, Graph.wsizex)
-            Graph.scaley = Scale(Graph.rangey, Graph.wsizey)
+            Graph.scalex = Scale(Graph.largestx - Graph.smallestx, Graph.wsizex)
+            Graph.scaley = Scale(Graph.largesty - Graph.smallesty, Graph.wsizey)
 
             'now do the scaling conversion
             For k = 0 To Graph.size
