@@ -125,9 +125,10 @@ Partial Friend Class PnPrintOptions
             ElseIf WhereAt = 10 Then
                 PnMDIForm.NextScreen()
             End If
-            ' If anything above throws, this line is skipped and PrintingIt stays True.
+            ' If anything above throws, this line is skipped and the handler below resets PrintingIt.
             PrintingIt = False
         Catch ex As Exception
+            PrintingIt = False
             report_error("PnPrOpt.PrintIt_Click", "Exception", "Exception: " & ex.ToString)
         End Try
 
