@@ -465,7 +465,7 @@ Friend Class PneumAcc
                 chkAPF.Visible = False
             Else
 
-                If InStr(SelectedSA.Actuator, "BC3") And (Not InStr(SelectedSA.ConfigString, "BC3D")) Then 'If the BC3 is selected
+                If InStr(SelectedSA.Actuator, "BC3") > 0 And InStr(SelectedSA.ConfigString, "BC3D") = 0 Then 'If the BC3 is selected
                     chkAPF.Visible = True
                 Else
                     chkAPF.Visible = False
