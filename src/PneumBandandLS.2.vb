@@ -10,7 +10,6 @@ Partial Module PneumBandandLS
         Dim n As Short
         Dim Temp As Single
         Dim TimeTemp As Single
-        Dim DistanceTemp As Single
         Dim TimeTaken As Single
         Dim FrictionLoad As Single
         Dim FrictionLoadinclined As Single
@@ -57,7 +56,6 @@ Partial Module PneumBandandLS
             PD(MatchedActuators).DistanceData(0) = 0
             PD(MatchedActuators).WhatSeries(0) = 0
             Worstcase = -1
-            DistanceTemp = 0
             ' For j = 1 the user's spacing is checked against the minimum in AD, which is in
             ' inches, so metric input goes through MMtoInch first. The check runs only when the
             ' default spacing is not chosen.
@@ -250,13 +248,13 @@ Partial Module PneumBandandLS
                     ' For orientations 4 and 5, the load's weight is added to or taken from SC
                     ' depending on PR.GoingUp and the sign of Distance. Orientation 4 uses the
                     ' sine of PR.Incline in degrees; orientation 5 uses the full weight.
-                    If (Not PR.GoingUp And MD(n).Distance < 0 Or PR.GoingUp And MD(n).Distance > 0) And (PR.Orientation = 4 Or PR.Orientation = 5) Then
+                    If (PR.GoingUp <> 1 And MD(n).Distance < 0 Or PR.GoingUp = 1 And MD(n).Distance > 0) And (PR.Orientation = 4 Or PR.Orientation = 5) Then
                         If PR.Orientation = 4 Then
                             SC = SC + (KilogramtoPound(MassofLoad) * Sin(PR.Incline * (3.14159 / 180)))
                         Else
                             SC = SC + KilogramtoPound(MassofLoad)
                         End If
-                    ElseIf (PR.GoingUp And MD(n).Distance > 0 Or Not PR.GoingUp And MD(n).Distance > 0) And (PR.Orientation = 4 Or PR.Orientation = 5) Then
+                    ElseIf (PR.GoingUp = 1 And MD(n).Distance < 0 Or PR.GoingUp <> 1 And MD(n).Distance > 0) And (PR.Orientation = 4 Or PR.Orientation = 5) Then
                         If PR.Orientation = 4 Then
                             SC = SC - (KilogramtoPound(MassofLoad) * Sin(PR.Incline * (3.14159 / 180)))
                         Else
@@ -294,7 +292,7 @@ Partial Module PneumBandandLS
                         Else
                             Stemp2 = 0.01
                             Dec = ((MD(n).Cap ^ 2) / (2 * MD(n).Distance)) / 1000
-                            MD(n).TotalTime = MD(n).Cap / Dec
+                            MD(n).TotalTime = MD(n).Cap / (Dec * 1000)
                             SweepVolume = (MD(n).Cap / Stemp2) / 1000
                         End If
                     Else
@@ -641,7 +639,7 @@ Partial Module PneumBandandLS
                     If Abs(TimeTaken) > 100 Then
                         TimeTaken = 100
                         MD(n).Cap = 100
-                        RC = ((MD(n).Cap ^ 2) / (2 * MD(n).Distance))
+                        Dec = ((TimeTaken ^ 2) / (2 * Dist))
                     End If
                     ' vel holds a time, not a velocity: the acceleration time v / a less the 0.01
                     ' s step. For example, 20 in/s over 40 in/s² gives 0.49 s. A negative value
@@ -712,7 +710,7 @@ Partial Module PneumBandandLS
                     ' (gauge + 14.7) / 14.7. This metric branch overwrites the value on each
                     ' motion, so the last motion's value remains.
                     SA(MatchedActuators).SweepVolume = 3.14159 * ((InchtoMM(SA(MatchedActuators).Bore) / 2) ^ 2) * (Abs(MD(n).Cap) * 60) / 1000
-                    SA(MatchedActuators).SweepVolume = SA(MatchedActuators).SweepVolume * (((BarstoPSI(MD(n).Pressure) + 14.7) - CalcPressureDrop(MMtoInch(DistanceTemp), SA(MatchedActuators).Bore)) / 14.7)
+                    SA(MatchedActuators).SweepVolume = SA(MatchedActuators).SweepVolume * (((BarstoPSI(MD(n).Pressure) + 14.7) - CalcPressureDrop(MMtoInch(MD(n).Cap), SA(MatchedActuators).Bore)) / 14.7)
                 Else
                     ' Dividing by 1728 gives cubic feet. For example, a 2 in bore at 20 in/s gives
                     ' 3.1416 * 1200 / 1728, about 2.18; at 80 psi with no drop, times 94.7 / 14.7,
