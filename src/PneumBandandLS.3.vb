@@ -100,7 +100,7 @@ Partial Module PneumBandandLS
                     msg(0) = "Failed. Load in Z is greater than Actuator Specs. "
                     ' The msg array is reused for both messages, and every element is overwritten
                     ' before it is joined.
-                    msg(1) = VB6.Format(PneumStruct.SA(PneumStruct.MatchedActuators).ForceValues(1), ".0")
+                    msg(1) = VB6.Format(PneumStruct.SA(PneumStruct.MatchedActuators).ForceValues(2), ".0")
                     msg(2) = " lbs > "
                     msg(3) = VB6.Format(PneumStruct.SA(PneumStruct.MatchedActuators).ActuatorValues(4), ".0")
                     msg(4) = " lbs"
@@ -111,7 +111,7 @@ Partial Module PneumBandandLS
                 If PneumStruct.SA(PneumStruct.MatchedActuators).ForceValues(1) > PneumStruct.SA(PneumStruct.MatchedActuators).ActuatorValues(3) Then
                     PneumStruct.SA(PneumStruct.MatchedActuators).Passed = False
                     msg(0) = "Failed. Load in Y is greater than Actuator Specs. "
-                    msg(1) = VB6.Format(PneumStruct.SA(PneumStruct.MatchedActuators).ForceValues(0), ".0")
+                    msg(1) = VB6.Format(PneumStruct.SA(PneumStruct.MatchedActuators).ForceValues(1), ".0")
                     msg(2) = " lbs > "
                     msg(3) = VB6.Format(PneumStruct.SA(PneumStruct.MatchedActuators).ActuatorValues(3), ".0")
                     msg(4) = " lbs"
