@@ -574,6 +574,7 @@ Partial Module PneumBandandLS
 					
 					' Each legacy load kind that is present adds one LFD entry to every segment:
 					' ActLoad, ExtLoad, or a force with any positive component.
+					J = -1
 					If PR.ActLoad > 0 Then
 						
 						J = J + 1
@@ -584,13 +585,13 @@ Partial Module PneumBandandLS
 						'UPGRADE_WARNING: Couldn't resolve default property of object MD.LFD.Initialize. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 						MD(i).LFD(J).Initialize()
 						
-						MD(i).LFD(0).ActLoad = PR.ActLoad
+						MD(i).LFD(J).ActLoad = PR.ActLoad
 						
-						MD(i).LFD(0).COG(0) = PR.LoadCenter(0)
+						MD(i).LFD(J).COG(0) = PR.LoadCenter(0)
 						
-						MD(i).LFD(0).COG(1) = PR.LoadCenter(1)
+						MD(i).LFD(J).COG(1) = PR.LoadCenter(1)
 						
-						MD(i).LFD(0).COG(2) = PR.LoadCenter(2)
+						MD(i).LFD(J).COG(2) = PR.LoadCenter(2)
 						
 					End If
 					
@@ -895,7 +896,7 @@ Partial Module PneumBandandLS
 				
 				'UPGRADE_WARNING: Couldn't resolve default property of object rate. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
 				'UPGRADE_WARNING: Couldn't resolve default property of object MsgBox(). Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-				MsgBox(rate & " loading not supported")
+				MsgBox(fileVersion & " loading not supported")
 				
                 Common.Loading = False
 			End If
@@ -909,6 +910,7 @@ Partial Module PneumBandandLS
             ' Any read failure is reported here under this procedure's name, including running
             ' past the end of a file shorter than its version's layout.
             Common.report_error("PneumB&LS.LoadPneumApp", "Exception", "Exception: " + excep.ToString())
+            If f > 0 Then FileClose(f)
 		End Try
 		
 	End Sub
