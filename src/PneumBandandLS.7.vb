@@ -147,7 +147,10 @@ Partial Module PneumBandandLS
             PnMDIForm.AllDialogsOpen.ShowReadOnly = False
             PnMDIForm.AllDialogsOpen.Filter = "PDF Files (*.pdf)|*.pdf"
             PnMDIForm.AllDialogsSave.Filter = "PDF Files (*.pdf)|*.pdf"
-            PnMDIForm.AllDialogsSave.ShowDialog()
+            If PnMDIForm.AllDialogsSave.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
+                pdfintf = Nothing
+                Exit Sub
+            End If
 
             PnMDIForm.AllDialogsOpen.FileName = PnMDIForm.AllDialogsSave.FileName
 
