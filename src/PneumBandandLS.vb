@@ -98,6 +98,7 @@ Module PneumBandandLS
 
             Waiting.Close()
         Catch ex As Exception
+            Waiting.Close()
             report_error("PneumB&LS.SizeActuators", "Exception", "Exception: " + ex.ToString)
         End Try
     End Sub
