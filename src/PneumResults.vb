@@ -192,7 +192,6 @@ Friend Class PneumResults
 
     Private Sub NoMatch_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NoMatch.SelectedIndexChanged
         Try
-            PR.ActuatorSelected = NoMatch.SelectedIndex
             Needed = GetItemData(NoMatch, NoMatch.SelectedIndex)
         Catch ex As Exception
             report_error("PneumResults.NoMatch_SelectedIndexChanged", "Exception", "Exception: " & ex.ToString)
@@ -245,7 +244,7 @@ Friend Class PneumResults
 
     Private Sub ViewProfile_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ViewProfile.Click
         Try
-            If PR.ActuatorSelected > -1 Then ViewMotion.ShowDialog()
+            If PR.ActuatorSelected > -1 Or NoMatch.SelectedIndex > -1 Then ViewMotion.ShowDialog()
         Catch ex As Exception
             report_error("PneumResults.ViewProfile_Click", "Exception", "Exception: " & ex.ToString)
         End Try
@@ -330,6 +329,9 @@ Friend Class PneumResults
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             SizeActuators()
+            ListActuators.Items.Clear()
+            NoMatch.Items.Clear()
+            LoadList()
         Catch ex As Exception
             report_error("PneumResults.Button1_Click", "Exception", "Exception: " & ex.ToString)
         End Try
