@@ -140,7 +140,7 @@ Friend Class PneumSwitches
 					LT = LeadTypes.Text
 					SwitchesAdded.Items.Add(SW & " with a " & LT)
 					'if a magnet is not selected then pick a default
-                    If SelectedSA.Actuator.Contains("MXP") Then
+                    If Not SelectedSA.Actuator.Contains("MXP") Then
                          If (InStr(SW, "Reed") > 0 Or InStr(SW, "Triac") > 0) And _
                          (PR.Magnet = 0 Or _
                          (SingleReedMagnet.Checked = False And DualReedMagnet.Checked = False)) Then
