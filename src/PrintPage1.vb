@@ -105,6 +105,10 @@ Public Class PrintPage1
 
         Catch ex As Exception
             report_error("PrintPage1.DrawOutput", "Exception", "Exception: " & ex.ToString)
+        Finally
+            If ft IsNot Nothing Then ft.Dispose()
+            If ft1 IsNot Nothing Then ft1.Dispose()
+            If line_color IsNot Nothing Then line_color.Dispose()
         End Try
 
     End Sub
