@@ -206,6 +206,11 @@ Public Class PrintPage2
 
         Catch ex As Exception
             report_error("PrintPage2.DrawOutput", "Exception", "Exception: " & ex.ToString)
+        Finally
+            If ft IsNot Nothing Then ft.Dispose()
+            If ft1 IsNot Nothing Then ft1.Dispose()
+            If ft2 IsNot Nothing Then ft2.Dispose()
+            If line_color IsNot Nothing Then line_color.Dispose()
         End Try
 
     End Sub
