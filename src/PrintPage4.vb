@@ -114,7 +114,6 @@ Public Class PrintPage4
         ' Uninitialised Singles start at 0, so segment 1 is treated as starting from rest and dist
         ' starts at zero.
         Dim prevvelocity As Single
-        Dim prevdist As Single
         Dim i As Integer
         Dim dist As Single
 
@@ -133,9 +132,9 @@ Public Class PrintPage4
             ' In English units this column shows the segment's own distance. The metric branch
             ' shows the running total dist instead.
             g.DrawString(VB6.Format(0.5 * Common.PD(PneumStruct.SelectedSA.ActinList).Timedata(i) * (prevvelocity + Common.PD(PneumStruct.SelectedSA.ActinList).Velocitydata(i)), "0.0#"), drawFont4, Brushes.Black, Common.table2.TableLoc.X + 265, Common.table2.TableLoc.Y + 10 + 20 * i)
-            ' Abs Distance adds Timedata values, so it is the running total of time. For example,
-            ' 0.2 and then 0.3 show 0.2 and 0.5.
-            g.DrawString(VB6.Format(Common.PD(PneumStruct.SelectedSA.ActinList).Timedata(i) + prevdist, "0.00"), drawFont4, Brushes.Black, Common.table2.TableLoc.X + 335, Common.table2.TableLoc.Y + 10 + 20 * i)
+            ' Abs Distance is the running total dist of the segment distances. For example,
+            ' 2.5 and then 1.5 show 2.5 and 4.0.
+            g.DrawString(VB6.Format(dist, "0.00"), drawFont4, Brushes.Black, Common.table2.TableLoc.X + 335, Common.table2.TableLoc.Y + 10 + 20 * i)
 
           Else
             dist = dist + 0.5 * Common.PD(PneumStruct.SelectedSA.ActinList).Timedata(i) * (prevvelocity + Common.PD(PneumStruct.SelectedSA.ActinList).Velocitydata(i))
@@ -146,19 +145,24 @@ Public Class PrintPage4
             g.DrawString(VB6.Format(Common.InchtoMM(Common.PD(PneumStruct.SelectedSA.ActinList).Velocitydata(i)), "0.00"), drawFont4, Brushes.Black, Common.table2.TableLoc.X + 125, Common.table2.TableLoc.Y + 10 + 20 * i)
             g.DrawString(VB6.Format(Common.PD(PneumStruct.SelectedSA.ActinList).Timedata(i), "0.0#"), drawFont4, Brushes.Black, Common.table2.TableLoc.X + 195, Common.table2.TableLoc.Y + 10 + 20 * i)
             g.DrawString(VB6.Format(Common.InchtoMM(dist), "0.00"), drawFont4, Brushes.Black, Common.table2.TableLoc.X + 265, Common.table2.TableLoc.Y + 10 + 20 * i)
-            g.DrawString(VB6.Format(Common.PD(PneumStruct.SelectedSA.ActinList).Timedata(i) + prevdist, "0.00"), drawFont4, Brushes.Black, Common.table2.TableLoc.X + 335, Common.table2.TableLoc.Y + 10 + 20 * i)
+            g.DrawString(VB6.Format(Common.InchtoMM(dist), "0.00"), drawFont4, Brushes.Black, Common.table2.TableLoc.X + 335, Common.table2.TableLoc.Y + 10 + 20 * i)
 
 
           End If
-          ' These are updated after the row is drawn, so the next segment starts from this
+          ' This is updated after the row is drawn, so the next segment starts from this
           ' segment's end velocity.
           prevvelocity = Common.PD(PneumStruct.SelectedSA.ActinList).Velocitydata(i)
-          prevdist = Common.PD(PneumStruct.SelectedSA.ActinList).Timedata(i) + prevdist
         Next
 
 
       End If
 
+      drawFont.Dispose()
+      drawFont2.Dispose()
+      drawFont4.Dispose()
+      pen.Dispose()
+      pen2.Dispose()
+      pen3.Dispose()
 
     Catch ex As System.Exception
       Call Common.report_error("PrintPage4.DrawOutput", "Exception", "Exception: " + ex.ToString())
