@@ -134,21 +134,18 @@ Public Class PrintPage5
             g.DrawString(largest2 / 2, SmallFont, Brushes.Black, loc2.X - 40, loc2.Y + 150 - 10)
             g.DrawString(largest2 * 0.25, SmallFont, Brushes.Black, loc2.X - 40, loc2.Y + 225 - 10)
 
-            ' A zero becomes 0.1 so that it still draws a visible sliver. The change is stored in
-            ' the field, so later repaints and the printed page show 0.1, not 0.
-            If User(0) = 0 Then User(0) = 0.1
-            height = scale1 * User(0)
+            ' A zero becomes 0.1 so that it still draws a visible sliver. The field keeps its
+            ' value, so later repaints and the printed page still show 0.
+            height = scale1 * If(User(0) = 0, 0.1F, User(0))
             g.FillRectangle(Brushes.Blue, loc1.X + 10, loc1.Y + (MaxSizeY - height), 10, height)
             ' The value label sits 20 pixels above the top of its bar.
             g.DrawString(User(0), NormalFont, Brushes.Black, loc1.X + 7, loc1.Y + (MaxSizeY - height) - 20)
 
-            If User(1) = 0 Then User(1) = 0.1
-            height = scale1 * User(1)
+            height = scale1 * If(User(1) = 0, 0.1F, User(1))
             g.FillRectangle(Brushes.Blue, loc1.X + 85, loc1.Y + (MaxSizeY - height), 10, height)
             g.DrawString(User(1), NormalFont, Brushes.Black, loc1.X + 82, loc1.Y + (MaxSizeY - height) - 20)
 
-            If User(2) = 0 Then User(2) = 0.1
-            height = scale1 * User(2)
+            height = scale1 * If(User(2) = 0, 0.1F, User(2))
             g.FillRectangle(Brushes.Blue, loc1.X + 160, loc1.Y + (MaxSizeY - height), 10, height)
             g.DrawString(User(2), NormalFont, Brushes.Black, loc1.X + 157, loc1.Y + (MaxSizeY - height) - 20)
 
@@ -166,13 +163,11 @@ Public Class PrintPage5
             ' The loads frame is only 154 wide because it holds two bar pairs. The last bar ends
             ' at loc2.X + 120.
             g.DrawRectangle(blackPen, loc2.X - 2, loc2.Y - 2, MaxSizeX + 4, MaxSizeY + 4)
-            If User(3) = 0 Then User(3) = 0.1
-            height = scale2 * User(3)
+            height = scale2 * If(User(3) = 0, 0.1F, User(3))
             g.FillRectangle(Brushes.Blue, loc2.X + 10, loc2.Y + (MaxSizeY - height), 10, height)
             g.DrawString(User(3), NormalFont, Brushes.Black, loc2.X + 7, loc2.Y + (MaxSizeY - height) - 20)
 
-            If User(4) = 0 Then User(4) = 0.1
-            height = scale2 * User(4)
+            height = scale2 * If(User(4) = 0, 0.1F, User(4))
             g.FillRectangle(Brushes.Blue, loc2.X + 85, loc2.Y + (MaxSizeY - height), 10, height)
             g.DrawString(User(4), NormalFont, Brushes.Black, loc2.X + 82, loc2.Y + (MaxSizeY - height) - 20)
 
@@ -205,6 +200,8 @@ Public Class PrintPage5
             End If
             g.DrawString("Moments" & units1, LargeFont, Brushes.Black, loc1.X + 20, loc1.Y - 30)
             g.DrawString("Loads" & units2, LargeFont, Brushes.Black, loc2.X + 20, loc2.Y - 30)
+            LargeFont.Dispose() : SmallFont.Dispose() : NormalFont.Dispose()
+            blackPen.Dispose() : grayPen.Dispose() : redPen.Dispose() : bluePen.Dispose()
         Catch ex As Exception
             report_error("PrintPage5.DrawOutput", "Exception", "Exception: " & ex.ToString)
         End Try
