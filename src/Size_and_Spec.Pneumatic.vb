@@ -144,7 +144,7 @@ Partial Module PneumBandandLS
                             End If
                         End If
                         If UserSettings.Units = "Metric" Then
-                            QueryPrice("APF", "ANY", InchtoMM(PR.Stroke))
+                            QueryPrice("APF", "ANY", MMtoInch(PR.Stroke))
                         Else
                             QueryPrice("APF", "ANY", PR.Stroke)
                         End If
@@ -330,7 +330,7 @@ Partial Module PneumBandandLS
                         QueryPrice("DW", bsKey, 0)
                         QueryPrice("SK", bsKey, CCC)
                     ElseIf (UserSettings.Units = "Metric") Then
-                        If PR.DefaultDistanceAux = True Then
+                        If PR.DefaultDistanceDual180 = True Then
                             CCC = SelectedSA.AuxCarrierDefaultDist
                         Else
                             ' Unlike carrier 1 on this path, the dual 180 distance is kept in
@@ -475,7 +475,7 @@ Partial Module PneumBandandLS
                             End If
                         End If
                         If UserSettings.Units = "Metric" Then
-                            QueryPrice("APF", "ANY", InchtoMM(PR.Stroke))
+                            QueryPrice("APF", "ANY", MMtoInch(PR.Stroke))
                         Else
                             QueryPrice("APF", "ANY", PR.Stroke)
                         End If
@@ -647,7 +647,7 @@ Partial Module PneumBandandLS
                         QueryPrice("DW", bsKey, 0)
                         QueryPrice("SK", bsKey, CCC)
                     ElseIf (UserSettings.Units = "Metric") Then
-                        If PR.DefaultDistanceAux = True Then
+                        If PR.DefaultDistanceDual180 = True Then
                             CCC = SelectedSA.AuxCarrierDefaultDist
                         Else
                             CCC = MMtoInch(PR.Dual180Distance)
