@@ -46,9 +46,9 @@ Friend Class pneumActuatorSpecs
             'set the actuator series to the rotated series string
             WhichActuator.Text = SelectedSA.ConfigString
 
-            ' This runs after the French block, so in metric it replaces the French Loads title.
+            ' This runs after the French block, so in metric it keeps the French Loads title.
             If UserSettings.Units = "Metric" Then
-                Me.Loads.TitleText = "Loads (N)"
+                If UserSettings.Language <> "French" Then Me.Loads.TitleText = "Loads (N)"
                 Me.Moments.TitleText = "Moments (Nm)"
             End If
 
