@@ -120,9 +120,9 @@ Friend Class AllVertF
             Else
                 GuidesMoments.Visible = False
             End If
-            ' The entry is resized again and, unless it is being edited, reinitialized before its
-            ' Supported flags are copied to the check boxes below.
-            ReDim Preserve MD(WhichSegment).LFD(EditWhichLoad)
+            ' The entry is resized again if the array is shorter and, unless it is being edited,
+            ' reinitialized before its Supported flags are copied to the check boxes below.
+            If UBound(MD(WhichSegment).LFD) < EditWhichLoad Then ReDim Preserve MD(WhichSegment).LFD(EditWhichLoad)
             If Not EditLoads Then MD(WhichSegment).LFD(EditWhichLoad).Initialize()
 
             ' Each assignment fires its CheckStateChanged handler, which writes the same value
