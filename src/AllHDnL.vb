@@ -74,7 +74,6 @@ Partial Friend Class AllHDnL
                     CGY.Text = CStr(.COG(1))
                     CGZ.Text = CStr(.COG(2))
                     Load_Renamed.Text = CStr(.ActLoad)
-                    .PercentLoad = 100.0!
                 End With
             Else
                 MD(WhichSegment).NumberLoads = EditWhichLoad

@@ -114,9 +114,6 @@ Friend Class AllSideL
                 CGY.Text = CStr(MD(WhichSegment).LFD(EditWhichLoad).COG(1))
                 CGZ.Text = CStr(MD(WhichSegment).LFD(EditWhichLoad).COG(2))
                 Load_Renamed.Text = CStr(MD(WhichSegment).LFD(EditWhichLoad).ActLoad)
-                ' An existing load is also reset to 100%, so the box filled later always starts at
-                ' 100.
-                MD(WhichSegment).LFD(EditWhichLoad).PercentLoad = 100
             Else
                 ' The count is raised before ReDim Preserve. ReDim Preserve grows the array to
                 ' EditWhichLoad and keeps the earlier loads.
@@ -140,7 +137,7 @@ Friend Class AllSideL
             Prevent(1).CheckState = MD(WhichSegment).LFD(EditWhichLoad).Supported(1)
             Prevent(2).CheckState = MD(WhichSegment).LFD(EditWhichLoad).Supported(2)
 
-            ' PercentLoad is set last so it shows the stored 100 in both branches. This fires
+            ' PercentLoad is set last so it shows the stored share in both branches. This fires
             ' PercentLoad_TextChanged once.
             PercentLoad.Text = MD(WhichSegment).LFD(EditWhichLoad).PercentLoad
 
