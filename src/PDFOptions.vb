@@ -426,6 +426,7 @@ Friend Class PDFOptions
                 End With
 
             Catch ex1 As Exception
+                PrintingIt = False
                 report_error("PDFOptions.PDFIt_Click", "Exception", "Exception: " & ex1.ToString)
 
                 ' Cleanup and leave
