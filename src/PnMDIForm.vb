@@ -876,7 +876,7 @@ ErrorHandler:
 		AllDialogsSave.Filter = "All Files (*.*) |*.*|Sizing Files (*.tsb) |*.tsb"
 		AllDialogsOpen.FilterIndex = 2
 		AllDialogsSave.FilterIndex = 2
-		AllDialogsSave.ShowDialog()
+		If AllDialogsSave.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 		' The chosen name is copied back so the next plain Save writes to the same file.
 		AllDialogsOpen.FileName = AllDialogsSave.FileName
 		SavePneumApp(AllDialogsOpen.FileName)
@@ -1303,7 +1303,7 @@ ErrorHandler:
 		AllDialogsSave.Filter = "All Files (*.*) |*.*|Sizing Files (*.tsb) |*.tsb"
 		AllDialogsOpen.FilterIndex = 2
 		AllDialogsSave.FilterIndex = 2
-		AllDialogsSave.ShowDialog()
+		If AllDialogsSave.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 		AllDialogsOpen.FileName = AllDialogsSave.FileName
 		SavePneumApp(AllDialogsOpen.FileName)
 		
