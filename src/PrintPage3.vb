@@ -153,6 +153,14 @@ Public Class PrintPage3
 
       Next
 
+      drawFont.Dispose()
+      drawFont2.Dispose()
+      drawFont3.Dispose()
+      drawFont4.Dispose()
+      pen.Dispose()
+      pen2.Dispose()
+      pen3.Dispose()
+
     Catch ex As System.Exception
       Call Common.report_error("PrintPage3.DrawOutput", "Exception", "Exception: " + ex.ToString())
     End Try
