@@ -165,6 +165,9 @@ Friend Class AllLoading
                         End If
                     End If
                 End If
+				' The force screens clear EditLoads as they open and the load screens do not, so
+				' it is cleared here too, before a new force is added.
+				EditLoads = False
 				' get all loads to display them
 				Loadloads()
 				
