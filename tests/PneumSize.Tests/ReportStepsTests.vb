@@ -300,6 +300,32 @@ Public Class ReportStepsTests
         Assert.Equal("MXP16N NP SK20.000 KK1 ", Wizard.Forms.AllReport.Configurator.Text)
     End Sub
 
+    <Fact>
+    Sub MetricApfAndDual180DistanceGoIntoTheCodeInInches()
+        ' A 500 mm stroke prices the APF for 19.685 in, and a 400 mm dual 180 distance is DW15.748.
+        Wizard.NewApplication("Metric")
+        Wizard.Step2("BC3", 1, "500")
+        Wizard.AddMotion("200", "1", "1", "6")
+        Wizard.SizeIt()
+        Wizard.ToAccessories()
+        Wizard.Click(Wizard.Forms.PneumAcc.chkAPF)
+        NoSwitchesToReport()
+        Assert.Contains(Lines(Wizard.Forms.AllReport.Abbrevs.Text), Function(l) l.StartsWith("APF19.68"))
+        Wizard.NewApplication("Metric")
+        Wizard.Step2("BC3", 1, "500", carriers:="TwoDual180", dialogs:=Sub(f)
+                                                                           Dim d = CType(f, pnTwoDual)
+                                                                           Wizard.Click(d.DefineDistance)
+                                                                           d.DefineDistance.Checked = True
+                                                                           d.Distance.Text = "400"
+                                                                           d.btnDone.PerformClick()
+                                                                       End Sub)
+        Wizard.AddMotion("200", "1", "1", "6")
+        Wizard.SizeIt()
+        Wizard.ToAccessories()
+        NoSwitchesToReport()
+        Assert.Contains("DW15.748 ", Wizard.Forms.AllReport.Configurator.Text)
+    End Sub
+
     ' ---- Sizing report: prices and currency ----
 
     <Fact>

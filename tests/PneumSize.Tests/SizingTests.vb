@@ -67,4 +67,43 @@ Public Class SizingTests
         Assert.Equal("Failed", verdict)
         Assert.Contains("Fail", reasons)
     End Sub
+
+    <Fact>
+    Sub AMetricLiftAfterAFirstMoveDownMustRaiseTheWeight()
+        ' Vertical with the first move down, so the reversed second move lifts the 15 kg (147 N),
+        ' more than the MXP16N's bore gives at 6 bar.
+        Wizard.NewApplication("Metric")
+        Wizard.Step2("MXP-N", 5, "300", dialogs:=Sub(f)
+                                                     If TypeOf f Is AllWhichisup Then CType(f, AllWhichisup).WhereGoing(1).Checked = True
+                                                     f.Close()
+                                                 End Sub)
+        Assert.Equal(1S, PR.GoingUp)
+        Wizard.AddMotion("200", "1", "15", "6")
+        Dim up As New Wizard.LoadAnswer("0") With {.Motion = Sub(f)
+                                                               Wizard.Move("200", "1", "6")(f)
+                                                               DirectCast(f, AllBasPrf).Reverse2.Checked = True
+                                                           End Sub}
+        Wizard.Run(Sub() Wizard.Forms.AllAdvPrf.AddVel.PerformClick(), AddressOf up.Answer)
+        Assert.True(MD(1).Distance < 0)
+        Wizard.SizeIt()
+        Dim mxp16 = Enumerable.Range(0, MatchedActuators + 1).Select(Function(i) SA(i)).First(Function(a) a.BriefConfig.StartsWith("MXP16N"))
+        Assert.False(mxp16.Passed)
+        Assert.StartsWith("Force created by pressure is not greater than weight", mxp16.Pressure)
+    End Sub
+
+    <Fact>
+    Sub AMetricMoveBySpeedTakesTwiceItsDistanceOverItsSpeed()
+        Wizard.NewApplication("Metric")
+        Wizard.Step2("MXP-N", 1, "300")
+        Dim bySpeed As New Wizard.LoadAnswer("3") With {.Motion = Sub(f)
+                                                                     Dim m = DirectCast(f, AllBasPrf)
+                                                                     m.BySpeed.Checked = True
+                                                                     m.MoveDistance.Text = "250"
+                                                                     m.MaxVel.Text = "500"
+                                                                     m.PressureAvail.Text = "6"
+                                                                 End Sub}
+        Wizard.Run(Sub() Wizard.Forms.AllAdvPrf.AddVel.PerformClick(), AddressOf bySpeed.Answer)
+        Wizard.SizeIt()
+        Assert.Equal(1.0, MD(0).TotalTime, 2)
+    End Sub
 End Class

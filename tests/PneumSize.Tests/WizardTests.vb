@@ -65,7 +65,11 @@ Public Class WizardTests
         Assert.False(MD(1).IsProfile)
         Assert.Equal(0.5!, MD(1).DwellTime)
         Assert.True(p.PrData.Items.Count >= 2)
-        Assert.NotEmpty(p.ZedGraphControl1.GraphPane.CurveList)
+        ' One two-point curve a pair of points, drawn afresh, and the scaling curve.
+        Dim pane = p.ZedGraphControl1.GraphPane
+        Assert.Equal(PD(0).Numpoints + 1, pane.CurveList.Count)
+        Assert.All(pane.CurveList.Where(Function(c) c.Label.Text <> "dummy"), Sub(c) Assert.Equal(2, c.Points.Count))
+        Assert.Equal("Velocity (in/s)", pane.YAxis.Title.Text)
         Assert.Equal({FailedMessages(65)}, Wizard.SizeIt("0"))
         Assert.Equal(3, WhereAt)
     End Sub
@@ -142,6 +146,63 @@ Public Class WizardTests
                                        End Sub)
             Assert.Equal({"5.00", "3.00", "8.00"}, shown)
             Assert.Equal({5.0!, 3.0!, 8.0!}, MD(0).LFD(0).Force)
+        Next
+    End Sub
+
+    <Fact>
+    Sub EditingTheFirstOfTwoVerticalForcesKeepsTheSecond()
+        Wizard.NewApplication()
+        Wizard.Step2(orientation:=5)
+        Dim editing = False
+        Dim listed As New List(Of String)
+        Wizard.AddMotionWithForces(Sub(l)
+                                       l.AddForce.PerformClick()
+                                       l.AddForce.PerformClick()
+                                       l.Loads.Items(0).Focused = True
+                                       editing = True
+                                       l.EditIt.PerformClick()
+                                       listed.AddRange(l.Loads.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                                   End Sub,
+                                   Sub(f)
+                                       If Not editing Then Wizard.Find(f, "Fx").Text = "4"
+                                   End Sub)
+        Assert.Equal(2, listed.Count)
+        Assert.Equal(1, MD(0).NumberLoads)
+        Assert.Equal(4.0!, MD(0).LFD(1).Force(0))
+    End Sub
+
+    <Fact>
+    Sub EditingALoadKeepsItsPercentShare()
+        For Each orientation In {1, 2, 3}
+            Wizard.NewApplication()
+            Wizard.Step2(orientation:=orientation)
+            Dim shown As String = Nothing
+            Dim editing = False
+            Dim listed = 0
+            Wizard.AddMotionWithForces(Sub(l)
+                                           l.AddLoad.PerformClick()
+                                           l.Loads.Items(0).Focused = True
+                                           editing = True
+                                           l.EditIt.PerformClick()
+                                           ' A force added after the edit is a new entry.
+                                           l.AddForce.PerformClick()
+                                           listed = l.Loads.Items.Count
+                                       End Sub,
+                                       Sub(f)
+                                           Dim percent = Wizard.Find(f, "PercentLoad")
+                                           If percent Is Nothing Then
+                                               Wizard.Find(f, "Fx").Text = "4"
+                                           ElseIf editing Then
+                                               shown = percent.Text
+                                           Else
+                                               Wizard.Find(f, "Load_Renamed").Text = "5"
+                                               percent.Text = "50"
+                                           End If
+                                       End Sub)
+            Assert.Equal("50", shown)
+            Assert.Equal(50.0!, MD(0).LFD(0).PercentLoad)
+            Assert.Equal(2, listed)
+            Assert.Equal(4.0!, MD(0).LFD(1).Force(0))
         Next
     End Sub
 
@@ -277,6 +338,46 @@ Public Class WizardTests
         Wizard.NewApplication()
         Wizard.Step2()
         Assert.Contains(FailedMessages(62), Wizard.AddMotion("10", "1", load:="0"))
+    End Sub
+
+    <Fact>
+    Sub ClickingARowAfterTheLastDwellLeavesOnlyItsEntrySelected()
+        Wizard.NewApplication()
+        Wizard.Step2()
+        Wizard.AddMotion("10", "1")
+        Wizard.AddDwell("0.5")
+        Dim p = Wizard.Forms.AllAdvPrf
+        Dim last = p.PrData.Items.Count - 1
+        p.PrData.Items(last).Selected = True
+        Wizard.Click(p.PrData)
+        Assert.True(MD(1).SelSegs)
+        p.PrData.Items(last).Selected = False
+        p.PrData.Items(0).Selected = True
+        Wizard.Click(p.PrData)
+        Assert.True(MD(0).SelSegs)
+        Assert.False(MD(1).SelSegs)
+        Assert.False(p.PrData.Items(last).Selected)
+        Assert.True(p.EditMotion.Enabled)
+    End Sub
+
+    <Fact>
+    Sub BreakApartSplitsATrapezoidalMoveIntoTwoRamps()
+        Wizard.NewApplication()
+        Wizard.Step2()
+        Dim answer As New Wizard.LoadAnswer("5") With {.Motion = Sub(f)
+                                                                    Wizard.Move("10", "1")(f)
+                                                                    DirectCast(f, AllBasPrf).MethodTime(0).Checked = True
+                                                                End Sub}
+        Wizard.Run(Sub() Wizard.Forms.AllAdvPrf.AddVel.PerformClick(), AddressOf answer.Answer)
+        Assert.Equal(0S, MD(0).Method)
+        Dim p = Wizard.Forms.AllAdvPrf
+        p.PrData.Items(0).Selected = True
+        Wizard.Click(p.PrData)
+        Assert.Equal({FailedMessages(48)}, Wizard.Run(Sub() Wizard.Main.mnuBreakApart.PerformClick()))
+        Assert.Equal(1, NumberMotions)
+        Assert.False(MD(0).IsProfile)
+        Assert.False(MD(1).IsProfile)
+        Assert.Equal(10.0!, MD(0).DistTraveled + MD(1).DistTraveled, 3)
     End Sub
 
     <Fact>
