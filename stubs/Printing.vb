@@ -1,6 +1,6 @@
 ' Stand-ins for the printing pieces PneumSize reaches outside .NET: the Visual Basic Power Packs PrintForm
 ' component (PDFOptions keeps one only to read the printer's name), the CDIntf interface of the PDF
-' print driver (PrintToPDF in PneumBandandLS.7.vb) and Windows Script Host's WScript.Network object
+' print driver (PrintToPDF in PneumBandandLS.SavePneumApp.vb) and Windows Script Host's WScript.Network object
 ' (PDFOptions puts the default printer back with it). Power Packs, the PDF driver and WScript are not to be
 ' had here; these are plain stand-ins with the members PneumSize calls, written from the callers.
 Option Strict Off
