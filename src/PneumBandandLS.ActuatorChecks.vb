@@ -208,10 +208,10 @@ Partial Module PneumBandandLS
             If j = 3 Then BreakawayForce = PneumStruct.AD(WA).BreakawayTwoDual180
 
             'calculate break away force
-            BreakawayForce = BreakawayForce * 3.14159 * (PneumStruct.SA(PneumStruct.MatchedActuators).Bore / 2) ^ 2
+            BreakawayForce = BreakawayForce * Common.PI * (PneumStruct.SA(PneumStruct.MatchedActuators).Bore / 2) ^ 2
 
             'calculate possible force based off of pressure
-            FInLbs = Pressure * 3.14159 * (PneumStruct.SA(PneumStruct.MatchedActuators).Bore / 2) ^ 2
+            FInLbs = Pressure * Common.PI * (PneumStruct.SA(PneumStruct.MatchedActuators).Bore / 2) ^ 2
 
             If UserSettings.Units = "English" Then
                 PneumStruct.SA(PneumStruct.MatchedActuators).ForceAvailable(0) = FInLbs

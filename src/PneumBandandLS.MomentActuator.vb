@@ -235,7 +235,7 @@ Partial Module PneumBandandLS
                 ' about 15.7 lbf. FA must be reassigned above on each pass, or this multiplication
                 ' would compound across motions. For j from 0 to 4, one of the four lines above
                 ' always reassigns it.
-                FA = FA * 3.14159 * ((SA(MatchedActuators).Bore / 2) ^ 2)
+                FA = FA * Common.PI * ((SA(MatchedActuators).Bore / 2) ^ 2)
                 If "Metric" = UserSettings.Units Then
                     MassofLoad = GetMass(n)
                     ' Time holds an effective pressure: 85% of the supply pressure converted to
@@ -243,20 +243,20 @@ Partial Module PneumBandandLS
                     Time = 0.85 * BarstoPSI(MD(n).Pressure) - CalcPressureDrop(MMtoInch(MD(n).Cap), SA(MatchedActuators).Bore)
                     ' Gross force in lbf is pressure times piston area, with Bore in inches. For
                     ' example, 74 psi on a 1.5 in bore (1.767 in²) gives about 130.8 lbf.
-                    SA(MatchedActuators).ForceAvailable(0) = Time * (3.14159 * ((SA(MatchedActuators).Bore / 2) ^ 2))
-                    SC = Time * (3.14159 * ((SA(MatchedActuators).Bore / 2) ^ 2)) - NewtontoLbf(GetFx(n)) - FA
+                    SA(MatchedActuators).ForceAvailable(0) = Time * (Common.PI * ((SA(MatchedActuators).Bore / 2) ^ 2))
+                    SC = Time * (Common.PI * ((SA(MatchedActuators).Bore / 2) ^ 2)) - NewtontoLbf(GetFx(n)) - FA
                     ' For orientations 4 and 5, the load's weight is added to or taken from SC
                     ' depending on PR.GoingUp and the sign of Distance. Orientation 4 uses the
                     ' sine of PR.Incline in degrees; orientation 5 uses the full weight.
                     If (PR.GoingUp <> 1 And MD(n).Distance < 0 Or PR.GoingUp = 1 And MD(n).Distance > 0) And (PR.Orientation = 4 Or PR.Orientation = 5) Then
                         If PR.Orientation = 4 Then
-                            SC = SC + (KilogramtoPound(MassofLoad) * Sin(PR.Incline * (3.14159 / 180)))
+                            SC = SC + (KilogramtoPound(MassofLoad) * Sin(PR.Incline * (Common.PI / 180)))
                         Else
                             SC = SC + KilogramtoPound(MassofLoad)
                         End If
                     ElseIf (PR.GoingUp = 1 And MD(n).Distance < 0 Or PR.GoingUp <> 1 And MD(n).Distance > 0) And (PR.Orientation = 4 Or PR.Orientation = 5) Then
                         If PR.Orientation = 4 Then
-                            SC = SC - (KilogramtoPound(MassofLoad) * Sin(PR.Incline * (3.14159 / 180)))
+                            SC = SC - (KilogramtoPound(MassofLoad) * Sin(PR.Incline * (Common.PI / 180)))
                         Else
                             SC = SC - KilogramtoPound(MassofLoad)
                         End If
@@ -310,17 +310,17 @@ Partial Module PneumBandandLS
                     ' Here the drop is taken at SA.MaxVel, the running maximum from earlier
                     ' motions.
                     Time = 0.85 * MD(n).Pressure - CalcPressureDrop(SA(MatchedActuators).MaxVel, SA(MatchedActuators).Bore)
-                    SA(MatchedActuators).ForceAvailable(0) = Time * (3.14159 * ((SA(MatchedActuators).Bore / 2) ^ 2))
-                    SC = (Time * (3.14159 * ((SA(MatchedActuators).Bore / 2) ^ 2))) - GetFx(n) - FA
+                    SA(MatchedActuators).ForceAvailable(0) = Time * (Common.PI * ((SA(MatchedActuators).Bore / 2) ^ 2))
+                    SC = (Time * (Common.PI * ((SA(MatchedActuators).Bore / 2) ^ 2))) - GetFx(n) - FA
                     If (((PR.GoingUp <> 1 And MD(n).Distance < 0) Or (PR.GoingUp = 1 And MD(n).Distance > 0)) And (PR.Orientation = 4 Or PR.Orientation = 5)) Then
                         If PR.Orientation = 4 Then
-                            SC = SC + (MassofLoad * Sin(PR.Incline * (3.14159 / 180)))
+                            SC = SC + (MassofLoad * Sin(PR.Incline * (Common.PI / 180)))
                         Else
                             SC = SC + MassofLoad
                         End If
                     ElseIf (((PR.GoingUp = 1 And MD(n).Distance < 0) Or (PR.GoingUp <> 1 And MD(n).Distance > 0)) And (PR.Orientation = 4 Or PR.Orientation = 5)) Then
                         If PR.Orientation = 4 Then
-                            SC = SC - (MassofLoad * Sin(PR.Incline * (3.14159 / 180)))
+                            SC = SC - (MassofLoad * Sin(PR.Incline * (Common.PI / 180)))
                         Else
                             SC = SC - MassofLoad
                         End If
@@ -422,9 +422,9 @@ Partial Module PneumBandandLS
                     ' at 30° incline and 0° tilt gives 5 on FrictionLoad, 0 on
                     ' FrictionLoadinclined and 8.66 on Decel.
                     If PR.Orientation = 4 Then
-                        FrictionLoad = (Decel * Sin(PR.Incline * (3.14159 / 180)))
-                        FrictionLoadinclined = (Decel * Sin(PR.Tilt * (3.14159 / 180)))
-                        Decel = Decel * Cos(PR.Incline * (3.14159 / 180)) * Cos(PR.Tilt * (3.14159 / 180))
+                        FrictionLoad = (Decel * Sin(PR.Incline * (Common.PI / 180)))
+                        FrictionLoadinclined = (Decel * Sin(PR.Tilt * (Common.PI / 180)))
+                        Decel = Decel * Cos(PR.Incline * (Common.PI / 180)) * Cos(PR.Tilt * (Common.PI / 180))
 
                     End If
                     SA(MatchedActuators).LoadFactor = AD(WA).LoadFactor
@@ -709,16 +709,16 @@ Partial Module PneumBandandLS
                     ' Swept air is piston area times Cap * 60 per minute, scaled to free air by
                     ' (gauge + 14.7) / 14.7. This metric branch overwrites the value on each
                     ' motion, so the last motion's value remains.
-                    SA(MatchedActuators).SweepVolume = 3.14159 * ((InchtoMM(SA(MatchedActuators).Bore) / 2) ^ 2) * (Abs(MD(n).Cap) * 60) / 1000
+                    SA(MatchedActuators).SweepVolume = Common.PI * ((InchtoMM(SA(MatchedActuators).Bore) / 2) ^ 2) * (Abs(MD(n).Cap) * 60) / 1000
                     SA(MatchedActuators).SweepVolume = SA(MatchedActuators).SweepVolume * (((BarstoPSI(MD(n).Pressure) + 14.7) - CalcPressureDrop(MMtoInch(MD(n).Cap), SA(MatchedActuators).Bore)) / 14.7)
                 Else
                     ' Dividing by 1728 gives cubic feet. For example, a 2 in bore at 20 in/s gives
                     ' 3.1416 * 1200 / 1728, about 2.18; at 80 psi with no drop, times 94.7 / 14.7,
                     ' about 14.1. The stored value is replaced only when the unscaled figure
                     ' exceeds it.
-                    If 3.14159 * ((SA(MatchedActuators).Bore / 2) ^ 2) * (MD(n).Cap * 60) / 1728 > SA(MatchedActuators).SweepVolume Then
+                    If Common.PI * ((SA(MatchedActuators).Bore / 2) ^ 2) * (MD(n).Cap * 60) / 1728 > SA(MatchedActuators).SweepVolume Then
 
-                        SA(MatchedActuators).SweepVolume = 3.14159 * ((SA(MatchedActuators).Bore / 2) ^ 2) * (MD(n).Cap * 60) / 1728
+                        SA(MatchedActuators).SweepVolume = Common.PI * ((SA(MatchedActuators).Bore / 2) ^ 2) * (MD(n).Cap * 60) / 1728
                         SA(MatchedActuators).SweepVolume = SA(MatchedActuators).SweepVolume * (((MD(n).Pressure + 14.7) - CalcPressureDrop(MD(n).Cap, SA(MatchedActuators).Bore)) / 14.7)
                     End If
                 End If

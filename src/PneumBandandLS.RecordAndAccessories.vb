@@ -269,7 +269,7 @@ Partial Module PneumBandandLS
                 ' Orientation 4 adds the share of the weight along the incline and orientation 5
                 ' adds the full weight to the drive force.
                 If PneumStruct.PR.Orientation = 4 Then
-                    FdLbs = CSng(FdLbs + (Sin(PneumStruct.PR.Incline * (3.14159 / 180)) * (MsLb * GsInches)))
+                    FdLbs = CSng(FdLbs + (Sin(PneumStruct.PR.Incline * (Common.PI / 180)) * (MsLb * GsInches)))
                 ElseIf PneumStruct.PR.Orientation = 5 Then
                     FdLbs = FdLbs + MsLb * GsInches
                 End If
