@@ -50,7 +50,7 @@ Friend Class PneumLoadOrient
         Try
             Dim temp As Short
             Dim Error_Renamed As Boolean = True
-            listDyn = list1
+            listDyn = catalogueBoxes
             ' Series(0) to Series(3) are written by the BC2, BC3, BC4 and LinearSlides boxes, and
             ' Series(4) to Series(6) by the catalogue boxes. Only 1 (Checked) passes;
             ' Indeterminate (2) does not count.
@@ -182,7 +182,7 @@ Friend Class PneumLoadOrient
         End Try
     End Sub
     Dim ActNames(2) As String
-    Dim list1 As New ArrayList
+    Dim catalogueBoxes As New ArrayList
     ''' <summary>
     ''' Both this sub and PneumLoadOrient_Load handle Load. The checks forced here on Standard and
     ''' BC3, and the writes to Series(4) to Series(6), meet the state restored there, so the order
@@ -227,14 +227,14 @@ Friend Class PneumLoadOrient
                 TempChk.Size = New Size(100, 20)
                 formFont = New Font("Arial", 8)
                 TempChk.Font = formFont
-                Me.list1.Add(TempChk)
-                AddHandler TempChk.Click, AddressOf test1_click
+                Me.catalogueBoxes.Add(TempChk)
+                AddHandler TempChk.Click, AddressOf CatalogueSeries_Click
                 If Not dynIsClicked Then TempChk.Checked = True
                 yPos = 20 + y * 20
 
             Next
             For y = 0 To NumActuators - 1
-                Me.ActSelection.Controls.Add(DirectCast(list1.Item(y), Control))
+                Me.ActSelection.Controls.Add(DirectCast(catalogueBoxes.Item(y), Control))
             Next
 
             BC2.Location = New Point(12, yPos + 20)
@@ -245,10 +245,10 @@ Friend Class PneumLoadOrient
             Standard.Checked = True
             BC3.Checked = True
             ' These values match every dynamic box being checked at creation, before any click
-            ' runs test1_click. After a click the boxes keep the user's ticks, which test1_click
-            ' reads back.
+            ' runs CatalogueSeries_Click. After a click the boxes keep the user's ticks, which
+            ' CatalogueSeries_Click reads back.
             If dynIsClicked Then
-                test1_click(Nothing, Nothing)
+                CatalogueSeries_Click(Nothing, Nothing)
             Else
                 PR.Series(4) = 1
                 PR.Series(5) = 1
@@ -262,7 +262,7 @@ Friend Class PneumLoadOrient
         End Try
 
     End Sub
-    Private Sub test1_click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CatalogueSeries_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Try
             dynIsClicked = False
@@ -273,7 +273,7 @@ Friend Class PneumLoadOrient
             ' True only if at least one box is checked.
             For temp = 0 To NumActuators - 1
                 chk = New CheckBox
-                chk = DirectCast(list1.Item(temp), Control)
+                chk = DirectCast(catalogueBoxes.Item(temp), Control)
                 If chk.Checked = True Then
                     WhichActuators(temp) = True
                     ' GetActuatorQuantity can return "error" or "". CInt then throws, and the
@@ -303,9 +303,9 @@ Friend Class PneumLoadOrient
                 End If
             Next
             If dynIsClicked Then
-                ' Assigning an ArrayList copies the reference, so listDyn and list1 are the same
-                ' list and both see later changes.
-                listDyn = list1
+                ' Assigning an ArrayList copies the reference, so listDyn and catalogueBoxes are
+                ' the same list and both see later changes.
+                listDyn = catalogueBoxes
             End If
         Catch e1 As Exception
             MsgBox("Caught something: szPenum test1_click")
