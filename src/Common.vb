@@ -302,14 +302,14 @@ Module Common
 
     Public Function DegreetoRadian(ByVal Degree As Double) As Double
         Try
-            Return CType(CDbl(Degree) * PI / 180, Double)
+            Return Degree * PI / 180
         Catch ex As Exception
             Common.report_error("Common.DegreetoRadian", "Exception", "Exception: " & ex.ToString)
         End Try
     End Function
     Public Function OuncetoGram(ByRef Ounce As Double) As Double
         Try
-            Return CType(Ounce * 28.3495, Double)
+            Return Ounce * 28.3495
         Catch ex As Exception
             Common.report_error("Common.OuncetoGram", "Exception", "Exception: " & ex.ToString)
         End Try
