@@ -1304,7 +1304,6 @@ Friend Class AllAdvPrf
 
             GotOne = False
 
-            ZedGraphControl1.GraphPane.CurveList.Clear()
             DrawGraph()
 
 
@@ -1386,7 +1385,6 @@ Friend Class AllAdvPrf
             PrData.Refresh()
             GotOne = False
 
-            ZedGraphControl1.GraphPane.CurveList.Clear()
             DrawGraph()
 
         Catch ex As Exception
@@ -1490,7 +1488,6 @@ Friend Class AllAdvPrf
             End If
             GotOne = False
 
-            ZedGraphControl1.GraphPane.CurveList.Clear()
             DrawGraph()
         Catch ex As Exception
             report_error("AllAdvPrf.btnBreakApart", "Exception", "Exception: " + ex.ToString)
@@ -1554,7 +1551,6 @@ Friend Class AllAdvPrf
 
             GotASegment = True
 
-            ZedGraphControl1.GraphPane.CurveList.Clear()
             DrawGraph()
 
         Catch ex As Exception
@@ -1653,7 +1649,6 @@ Friend Class AllAdvPrf
 
             End If
             GotOne = False
-            ZedGraphControl1.GraphPane.CurveList.Clear()
             DrawGraph()
         Catch ex As Exception
             report_error("AllAdvPrf.btnPasteSegs", "Exception", "Exception: " + ex.ToString)

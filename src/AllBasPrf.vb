@@ -386,7 +386,6 @@ Friend Class AllBasPrf
             If FoundFault = False Then
                 CalcProfile()
             End If
-            AllAdvPrf.ZedGraphControl1.GraphPane.CurveList.Clear()
             AllAdvPrf.DrawGraph()
         Catch ex As Exception
             MsgBox("Caught something: AllBasPrf View_Click")
@@ -479,7 +478,6 @@ Friend Class AllBasPrf
                 ' These run after Close returns; a failed check leaves the dialog open and the
                 ' profile as it was.
                 AllAdvPrf.AddVel2()
-                AllAdvPrf.ZedGraphControl1.GraphPane.CurveList.Clear()
                 AllAdvPrf.DrawGraph()
             End If
         Catch ex As Exception
