@@ -26,16 +26,15 @@ Partial Friend Class PnPrintOptions
             '---      Like the name says, let's print stuff
             PrintingIt = True
             ProgInd = PneumStruct.PR.CurrentScreen                     'Store current Screen because current screen gets messed up
-            ' Each pass sets the same flags, so the copy count only decides whether any page is
-            ' flagged. An empty, zero or non-numeric entry gives Val 0, the loop never runs and
-            ' nothing prints. Values above 32767 make CShort throw into the handler below.
+            ' Each pass prints the ticked pages once, so each copy comes out whole. An empty, zero
+            ' or non-numeric entry gives Val 0, the loop never runs and nothing prints. Values
+            ' above 32767 make CShort throw into the handler below.
             For j = 1 To CShort(Val(HowMany.Text))
                 If ReportOption.CheckState = CheckState.Checked Then Pages(0) = True
                 If BreakDownOption.CheckState = CheckState.Checked Then Pages(1) = True
                 If GraphOption.CheckState = CheckState.Checked Then Pages(2) = True
                 If MotionProfile.CheckState = CheckState.Checked Then Pages(3) = True
                 If LoadProfile.CheckState = CheckState.Checked Then Pages(4) = True
-            Next j
             AllReport.Close()
             AllData.Close()
             pneumActuatorSpecs.Close()
@@ -91,6 +90,7 @@ Partial Friend Class PnPrintOptions
                     PrintPage3.Close()
                 End If
             End If
+            Next j
             Me.Close()
             ' Every value from 1 to 10 calls NextScreen. Any other value closes this dialog
             ' without moving on.

@@ -73,6 +73,13 @@ Public Class PrintTests
         Assert.Contains("LS06 SK20.000", text)
         Assert.Contains("Stroke, per inch", text)
         IO.File.Delete(printed(0))
+
+        before = PdfFiles()
+        Print("2", "ReportOption")
+        printed = NewPdfs(before, 2)
+        Assert.Equal(2, printed.Count)
+        Assert.All(printed, Sub(p) Assert.Contains("LS06 SK20.000", PdfText(p)))
+        printed.ForEach(AddressOf IO.File.Delete)
     End Sub
 
     <Fact>
