@@ -28,12 +28,12 @@ Friend Class PneumLoadOrient
         Dim Answer As Short
         Dim MsgBackBeforeFinish As Object
         Dim FormInstance As Object
-        FormInstance = New Object
-        MsgBackBeforeFinish = New Object
+        FormInstance = PASelect
+        MsgBackBeforeFinish = Nothing
         Try
             ' When StartingNew is set, the confirmation is skipped.
             If Not StartingNew Then
-                Answer = MsgBox("If you go back all the information on the current application will be lost." & Chr(13) & Chr(13) & "Do you still want to go back?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, MsgBackBeforeFinish)
+                Answer = MsgBox("If you go back all the information on the current application will be lost." & Chr(13) & Chr(13) & "Do you still want to go back?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBackBeforeFinish)
                 If Answer = MsgBoxResult.No Then Exit Sub
             End If
             Me.Close()

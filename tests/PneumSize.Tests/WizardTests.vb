@@ -232,6 +232,16 @@ Public Class WizardTests
     End Sub
 
     <Fact>
+    Sub BackFromStepTwoAsksFirstAndShowsTheUnitsScreen()
+        Wizard.NewApplication()
+        Dim seen = Wizard.Run(Sub() Wizard.Forms.PneumLoadOrient.btnBack_Click(), reply:=Function(t) DialogResult.Yes)
+        Assert.Equal(1, seen.Count)
+        Assert.StartsWith(FailedMessages(30), seen(0))
+        Assert.True(Wizard.Forms.PASelect.Visible)
+        Assert.False(Wizard.Forms.PneumLoadOrient.Visible)
+    End Sub
+
+    <Fact>
     Sub CatalogueSeriesTicksSurvivePrevious()
         Wizard.NewApplication()
         Wizard.Step2("BC3 MXP-N MXP-P")
