@@ -191,7 +191,9 @@ Friend Class AllBasPrf
             AccelUnit.Text = User.Accel
             PressureUnit.Text = User.Pressure
 
-            If UserSettings.Units = "English" Then
+            ' An edited motion keeps the pressure it was stored with.
+            If EditMode Then
+            ElseIf UserSettings.Units = "English" Then
                 MD(Needed).Pressure = 60
             Else
                 MD(Needed).Pressure = 6

@@ -210,7 +210,7 @@ Public Class WizardTests
     Sub EditingAnEarlierMotionKeepsTheMotionsAfterIt()
         Wizard.NewApplication()
         Wizard.Step2()
-        Wizard.AddMotion("10", "1")
+        Wizard.AddMotion("10", "1", pressure:="80")
         Dim bySpeed As New Wizard.LoadAnswer("5") With {.Motion = Sub(f)
                                                                      Dim m = DirectCast(f, AllBasPrf)
                                                                      m.BySpeed.Checked = True
@@ -227,6 +227,7 @@ Public Class WizardTests
         Wizard.Run(Sub() p.EditMotion.PerformClick(), AddressOf edit.Answer)
         Assert.Equal(2, NumberMotions)
         Assert.Equal(2.0!, MD(0).TotalTime)
+        Assert.Equal(80.0!, MD(0).Pressure)
         Assert.False(MD(1).ByTime)
         Assert.Equal(0.5!, MD(2).DwellTime)
     End Sub
