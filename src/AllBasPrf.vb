@@ -364,7 +364,7 @@ Friend Class AllBasPrf
                 ' And and Or evaluate both sides. The accel/decel time must leave a constant-speed
                 ' phase: with move time 2 and AccDecTime 1, TAccel = 2 − 2·1 = 0, which is
                 ' rejected.
-                If MethodTime.Item(2).Checked = True And (AccDecTime.Value = 0 Or (AccDecTime.Value * 2) = MoveTime.Text) Then
+                If MethodTime.Item(2).Checked = True And (AccDecTime.Value = 0 Or (AccDecTime.Value * 2) >= MoveTime.Text) Then
                     ErrorNum = MsgBox(Common.FailedMessages(58))
                     FoundFault = True
                 End If
@@ -426,7 +426,7 @@ Friend Class AllBasPrf
                     ErrorNum = MsgBox(Common.FailedMessages(57))
                     FoundFault = True
                 End If
-                If MethodTime.Item(2).Checked = True And (AccDecTime.Value = 0 Or (AccDecTime.Value * 2) = MoveTime.Text) Then
+                If MethodTime.Item(2).Checked = True And (AccDecTime.Value = 0 Or (AccDecTime.Value * 2) >= MoveTime.Text) Then
                     ErrorNum = MsgBox(Common.FailedMessages(58))
                     FoundFault = True
                 End If
@@ -569,9 +569,9 @@ Friend Class AllBasPrf
                 End If
                 ' Example in time mode: Dist 4 with move time 2 on triangle gives AccelTime 1.99,
                 ' Vel 8/1.99 ≈ 4.02 and Accel ≈ 2.02. On accel/decel with Limiter 0.5 it gives
-                ' TAccel 1, Vel 16 and Accel 32. Either way the three phases add back up to the
-                ' move time.
-                Vel = (2 * Dist) / AccelTime
+                ' TAccel 1, Vel 4/1.5 ≈ 2.67 and Accel ≈ 5.33. Either way the three phases add back
+                ' up to the move time.
+                If MD(Needed).Method = 2 Then Vel = Dist / (MoveTotalTime - AccelTime) Else Vel = (2 * Dist) / AccelTime
                 Accel = Vel / AccelTime
             Else
                 Vel = MD(Needed).Cap

@@ -243,6 +243,30 @@ Public Class WizardTests
     End Sub
 
     <Fact>
+    Sub AnAccelDecelMoveNeedsASteadyPhaseAndPeaksAtItsDistanceOverTheTimeLeft()
+        Wizard.NewApplication()
+        Wizard.Step2()
+        Wizard.AddMotion("10", "1")
+        ' As a file read in can hold it: the accel/decel method, whose buttons this screen hides.
+        MD(0).Method = 2
+        MD(0).Limiter = 0.25
+        Dim p = Wizard.Forms.AllAdvPrf
+        p.PrData.Items(0).Selected = True
+        Wizard.Click(p.PrData)
+        Dim peak As String = Nothing
+        Dim edit As New Wizard.LoadAnswer("0") With {.Motion = Sub(f)
+                                                                  Dim m = DirectCast(f, AllBasPrf)
+                                                                  m.View.PerformClick()
+                                                                  peak = m.MaxSpeed.Text
+                                                                  m.AccDecTime.Text = "0.75"
+                                                              End Sub}
+        Dim seen = Wizard.Run(Sub() p.EditMotion.PerformClick(), AddressOf edit.Answer)
+        Assert.Equal("13.33", peak)
+        Assert.Equal({FailedMessages(58)}, seen)
+        Assert.Equal(0.25!, MD(0).Limiter)
+    End Sub
+
+    <Fact>
     Sub CatalogueSeriesTicksSurvivePrevious()
         Wizard.NewApplication()
         Wizard.Step2("BC3 MXP-N MXP-P")
