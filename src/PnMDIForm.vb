@@ -51,7 +51,7 @@ Friend Class PnMDIForm
 		
 		helpProvider1 = New System.Windows.Forms.HelpProvider
 		helpProvider1.SetShowHelp(Me, True)
-		helpProvider1.HelpNamespace = "\pneums.chm"
+		helpProvider1.HelpNamespace = AppPath & "\pneums.chm"
 		
 		' Image indices follow the image list, not toolbar order: Size uses 7 and Options uses 6.
 		btnNew.Image = PAImageList.Images.Item(0)
@@ -711,7 +711,7 @@ L0:
 		' FilterIndex is 1-based, so 2 selects the *.tsb filter.
 		AllDialogsOpen.FilterIndex = 2
 		AllDialogsSave.FilterIndex = 2
-		AllDialogsOpen.ShowDialog()
+		If AllDialogsOpen.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 		' Keeps both dialogs on the same file name, so a later Save or Save As defaults to the
 		' file just opened.
 		AllDialogsSave.FileName = AllDialogsOpen.FileName
@@ -1281,7 +1281,7 @@ ErrorHandler:
 		AllDialogsSave.Filter = "All Files (*.*) |*.*| Sizing Files (*.tsb) |*.tsb"
 		AllDialogsOpen.FilterIndex = 2
 		AllDialogsSave.FilterIndex = 2
-		AllDialogsOpen.ShowDialog()
+		If AllDialogsOpen.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
 		AllDialogsSave.FileName = AllDialogsOpen.FileName
 		LoadPneumApp(AllDialogsOpen.FileName)
 		
