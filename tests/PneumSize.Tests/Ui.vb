@@ -12,7 +12,9 @@ Friend Module Ui
     ''' Runs the step; every modal dialog it opens (message boxes included) is handed to answer on the
     ''' UI thread at each showing, once its Load has returned, as a user sees it, and answer clicks or
     ''' closes it. Returns the texts of the message boxes seen. An exception thrown by an answer closes
-    ''' that dialog and every later one, so that the step ends, and then fails the test.
+    ''' that dialog and every later one, so that the step ends, and then fails the test; so does a step
+    ''' still running after two minutes (a dialog that its answer left open), naming the windows open
+    ''' and where the step waits.
     ''' </summary>
     Function Answering(ByVal answer As Action(Of Form), ByVal stepToRun As Action) As List(Of String)
         Dim seen As New List(Of String)
@@ -21,8 +23,14 @@ Friend Module Ui
         Dim hidden As EventHandler = Sub(sender, e) If Not DirectCast(sender, Form).Visible Then handled.Remove(DirectCast(sender, Form))
         Dim failure As Exception = Nothing
         Dim active = True
+        Dim deadline = Now.AddMinutes(2)
         Dim ticker As New Timer With {.Interval = 100}
         AddHandler ticker.Tick, Sub()
+                                    If failure Is Nothing AndAlso Now > deadline Then
+                                        failure = New TimeoutException("The step still runs after two minutes. Open windows: " &
+                                            String.Join(", ", Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible).Select(Function(f) f.GetType().Name & " """ & f.Text & """" & If(f.Modal, " (modal)", ""))) &
+                                            vbLf & "The step waits at:" & vbLf & Environment.StackTrace)
+                                    End If
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                         If Not (f.Modal AndAlso f.Visible) OrElse Loading(f) Then Continue For
                                         If failure IsNot Nothing Then
