@@ -311,6 +311,11 @@ Public Class SettingsTests
             If settings IsNot Nothing Then IO.File.WriteAllText(IO.Path.Combine(Folder, "Settings.Txt"), settings)
             server = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("Xvfb", "-displayfd 1 -screen 0 1280x1024x24") With {.UseShellExecute = False, .RedirectStandardOutput = True})
             display = ":" & server.StandardOutput.ReadLine().Trim()
+            ' The program starts once the display takes a client (up to 10 s), so that it never finds none.
+            Dim ready = Now.AddSeconds(10)
+            Do While Xdo("getdisplaygeometry") = "" AndAlso Now < ready
+                Threading.Thread.Sleep(100)
+            Loop
             Dim start As New Diagnostics.ProcessStartInfo("mono", ("PneumSize.exe " & application).Trim()) With {.UseShellExecute = False, .WorkingDirectory = Folder, .RedirectStandardError = True}
             start.EnvironmentVariables("DISPLAY") = display
             start.EnvironmentVariables("MONO_IOMAP") = "all"
